@@ -1,0 +1,4 @@
+Partial Class FrmErrorSetup
+    Inherits System.Windows.Forms.Form
+
+End Class
