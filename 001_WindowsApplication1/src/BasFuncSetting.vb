@@ -157,7 +157,7 @@ Module BasFuncSetting
             FuncSet.Chk_IN2_OverWriteOFF.Checked = True
         End If
         ''----------------TALLY COLOR Move----
-        TallyColor = GetIniInt("80SDICS_IniFile", "TallyColor", IniFile)
+        TallyColor = BasIniFunc.GetIniInt("80SDICS_IniFile", "TallyColor", IniFile)
         If TallyColor = 0 Then
             FuncSet.Btn_TallyRed.Checked = True
         ElseIf TallyColor = 1 Then

@@ -61,12 +61,12 @@ Module BasLogSetupFunc
 
         iniFileName = ModuleName & "_" & FrameName
 
-        GetPrivateProfileInt(iniFileName, "MaxLogEvent", 10000, IniFile)
+        BasIniFunc.GetPrivateProfileInt(iniFileName, "MaxLogEvent", 10000, IniFile)
         LogSetup.Txt_MaxLogEvent.Text = MaxLogEvent
         Old_MaxLogEvent = MaxLogEvent
 
         'イベントトリガーが登録されていない場合、デフォルト値を登録
-        LogEventTrgBuff = GetPrivateProfileInt(iniFileName, "LogEventTrgBuff", 7, IniFile)
+        LogEventTrgBuff = BasIniFunc.GetPrivateProfileInt(iniFileName, "LogEventTrgBuff", 7, IniFile)
         If (LogEventTrgBuff And 1) Then     'SELECT端子
             LogSetup.Chk_Trg_SELECT.Checked = True
         Else

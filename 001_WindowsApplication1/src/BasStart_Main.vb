@@ -25,6 +25,14 @@ Module BasStart_Main
         Public cbData As Integer
         Public lpData As String
     End Structure
+    '**********ランプ表示 (FrmMain.MakeIndicator の mode)
+    Public Enum IndicatorStatus
+        ON_ = 1
+        OFF = 3
+        DISABLE = 3
+    End Enum
+    '**********Module Manager
+    Public MainForm As FrmStart
     '**********
     Public BasSnmpFunc As Object
     Public BasLogViewFunc As Object
@@ -48,6 +56,9 @@ Module BasStart_Main
     End Sub
     <DllImport("user32.dll", EntryPoint:="FindWindow", SetLastError:=True)> _
     Public Function FindWindow(ByVal lpClassName As String, ByVal lpWindowName As String) As IntPtr
+    End Function
+    <DllImport("user32.dll", EntryPoint:="SetForegroundWindow")> _
+    Public Function SetForegroundWindow(ByVal hWnd As IntPtr) As Boolean
     End Function
     <DllImport("user32.dll", EntryPoint:="SendMessage", SetLastError:=True)> _
     Public Function SendMessage(ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByRef lParam As COPYDATASTRUCT) As Integer
@@ -459,8 +470,10 @@ Module BasStart_Main
             End Select
         Next myArg
 
-        ' Without an IP argument the program ends silently, before any mutex or window exists.
+        ' Without an IP argument the program is the Module Manager.
         If MY_IP = "" Then
+            MainForm = New FrmStart
+            Application.Run(MainForm)
             Exit Sub
         End If
         ' One instance per module/frame pair is enforced by a mutex named after the window title.
@@ -478,10 +491,10 @@ Module BasStart_Main
         SDI_Main.MachineName.Text = BasIniFunc.ModuleName & vbCrLf & "(" & BasIniFunc.FrameName & ")"
         F = System.Windows.Forms.Application.UserAppDataPath
         F1 = F
-        ' Strips the last two components of UserAppDataPath and keeps the trailing backslash. For
+        ' Strips the last two components of UserAppDataPath and keeps the trailing separator. For
         ' example, "...\Roaming\X\Y\1.0" becomes "...\Roaming\X\".
-        MAX_WRITE = F1.LastIndexOf("\")
-        MAX_WRITE = F1.LastIndexOf("\", MAX_WRITE - 1)
+        MAX_WRITE = F1.LastIndexOf(System.IO.Path.DirectorySeparatorChar)
+        MAX_WRITE = F1.LastIndexOf(System.IO.Path.DirectorySeparatorChar, MAX_WRITE - 1)
         F1 = F1.Substring(0, MAX_WRITE + 1)
         F2 = "Changeover Switcher GUI\"
         F3 = CStr(F1 & F2)

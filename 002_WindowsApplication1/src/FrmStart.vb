@@ -295,8 +295,8 @@ Public Class FrmStart
     Private Sub SaveFrameAndModuleInformation()
 
         Dim file_path As String = System.Windows.Forms.Application.UserAppDataPath
-        Dim idx As Integer = file_path.LastIndexOf("\")
-        idx = file_path.LastIndexOf("\", idx - 1)
+        Dim idx As Integer = file_path.LastIndexOf(System.IO.Path.DirectorySeparatorChar)
+        idx = file_path.LastIndexOf(System.IO.Path.DirectorySeparatorChar, idx - 1)
         ' The folder is created before writing because the writer cannot create missing
         ' directories.
         file_path = file_path.Substring(0, idx + 1) & "Changeover Switcher GUI" & "\"
@@ -363,8 +363,8 @@ Public Class FrmStart
     ''' </summary>
     Private Sub LoadFrameAndModuleInformation()
         Dim file_path As String = System.Windows.Forms.Application.UserAppDataPath
-        Dim idx As Integer = file_path.LastIndexOf("\")
-        idx = file_path.LastIndexOf("\", idx - 1)
+        Dim idx As Integer = file_path.LastIndexOf(System.IO.Path.DirectorySeparatorChar)
+        idx = file_path.LastIndexOf(System.IO.Path.DirectorySeparatorChar, idx - 1)
         file_path = file_path.Substring(0, idx + 1) & "Changeover Switcher GUI" & "\" & XMLsettingFile
         If Not System.IO.File.Exists(file_path) Then Exit Sub
 
@@ -694,8 +694,8 @@ Public Class FrmStart
     ''' </summary>
     Private Sub RenameSectionName(ByVal Type As Integer, ByRef OldSectionName As String, ByRef NewSectionName As String)
         Dim file_path As String = System.Windows.Forms.Application.UserAppDataPath
-        Dim idx As Integer = file_path.LastIndexOf("\")
-        idx = file_path.LastIndexOf("\", idx - 1)
+        Dim idx As Integer = file_path.LastIndexOf(System.IO.Path.DirectorySeparatorChar)
+        idx = file_path.LastIndexOf(System.IO.Path.DirectorySeparatorChar, idx - 1)
         file_path = file_path.Substring(0, idx + 1) & "Changeover Switcher GUI" & "\"
         If Type = 1 Then
             file_path &= "80SDICS.ini"
@@ -830,7 +830,7 @@ Public Class FrmStart
 
         ' The [Common] Module_Type entry must match the selected module's type. A missing entry
         ' reads as -1 and is rejected.
-        type_val = GetPrivateProfileInt("Common", "Module_Type", -1, OpenFileDialog1.FileName)
+        type_val = BasIniFunc.GetPrivateProfileInt("Common", "Module_Type", -1, OpenFileDialog1.FileName)
         If type = 1 Then
             If Not type_val = 1 Then
                 MsgBox("Select setting file for SDI")
@@ -907,8 +907,8 @@ Public Class FrmStart
 
     Private Sub DeleteModuleIniSetting(ByVal type As Integer, ByRef SectionName As String)
         Dim ini_file As String = System.Windows.Forms.Application.UserAppDataPath
-        Dim idx As Integer = ini_file.LastIndexOf("\")
-        idx = ini_file.LastIndexOf("\", idx - 1)
+        Dim idx As Integer = ini_file.LastIndexOf(System.IO.Path.DirectorySeparatorChar)
+        idx = ini_file.LastIndexOf(System.IO.Path.DirectorySeparatorChar, idx - 1)
         ini_file = ini_file.Substring(0, idx + 1) & "Changeover Switcher GUI" & "\"
         If type = 1 Then  'SDI
             ini_file = ini_file & "80SDICS.ini"
@@ -918,7 +918,7 @@ Public Class FrmStart
 
         ' A Nothing key makes WritePrivateProfileString delete the whole section. Sections are
         ' named "<module>_<frame>".
-        WritePrivateProfileString(SectionName, Nothing, Nothing, ini_file)
+        BasIniFunc.WritePrivateProfileString(SectionName, Nothing, Nothing, ini_file)
 
         ini_file = Me.GetAppPath() + "\"
 
@@ -928,7 +928,7 @@ Public Class FrmStart
             ini_file = ini_file & "UFM-80TSCS.ini"
         End If
 
-        WritePrivateProfileString(SectionName, Nothing, Nothing, ini_file)
+        BasIniFunc.WritePrivateProfileString(SectionName, Nothing, Nothing, ini_file)
     End Sub
 
     ''' <summary>

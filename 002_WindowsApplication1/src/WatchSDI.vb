@@ -156,8 +156,8 @@ Public Class WatchSDI
         ' UserAppDataPath ends in two more folders than needed, and the two LastIndexOf calls cut
         ' them off. For example "X\Co\App\1.0" becomes "X\Co\".
         IniFullPathName = Application.UserAppDataPath
-        Pos = IniFullPathName.LastIndexOf("\")
-        Pos = IniFullPathName.LastIndexOf("\", Pos - 1)
+        Pos = IniFullPathName.LastIndexOf(System.IO.Path.DirectorySeparatorChar)
+        Pos = IniFullPathName.LastIndexOf(System.IO.Path.DirectorySeparatorChar, Pos - 1)
         IniFilePathName = IniFullPathName.Substring(0, Pos + 1)
         IniFilePathName = IniFilePathName & "Changeover Switcher GUI\"
         IniFilePathName = IniFilePathName & "\80SDICS.ini"
