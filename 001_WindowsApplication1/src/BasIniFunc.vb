@@ -21,13 +21,15 @@ Module BasIniFunc
     '|wr|テキスト型(Firstb)   |→|アプリケーション名(Section) / セクション名
     '|wr|テキスト型(Item)    |→|キー名(Key)                  / 属性名
     '|wr|テキスト型(ITEM2)            |←→|データ(ByteData)            / 属性名セクション名の格納変数
-    Declare Function WritePrivateProfileString _
-   Lib "KERNEL32.DLL" _
-   Alias "WritePrivateProfileStringA" _
+    ' DllImport rather than Declare: a Declare copies its String arguments back after the call,
+    ' which fails for the Nothing key and value that delete a section.
+    <DllImport("KERNEL32.DLL", EntryPoint:="WritePrivateProfileStringA", CharSet:=CharSet.Ansi)> _
+    Function WritePrivateProfileString _
                         (ByVal lpAppName As String, _
                          ByVal lpKeyName As String, _
                          ByVal lpString As String, _
                          ByVal lpFileName As String) As Integer
+    End Function
     ''' <summary>
     ''' The ANSI entry point is used, so section, key, value and path are passed as ANSI strings.
     ''' </summary>

@@ -500,6 +500,7 @@ Module BasStart_Main
         F3 = CStr(F1 & F2)
         IniFile = F3
         IniFile += "\80SDICS.ini"
+        System.IO.Directory.CreateDirectory(F3)
 
         If ExistenceINI_File(IniFile) = False Then
             BasIniFunc.New_INI()
