@@ -93,6 +93,9 @@ Public Class FrmEthernet
     ''' survive. Load runs once, so call Init before showing it again to reload from Data_Byte.
     ''' </summary>
     Private Sub FrmEthernet_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' A modal dialog is only hidden by its close anyway; cancelling it would leave its owner
+        ' disabled under Mono.
+        If Me.Modal Then Exit Sub
         e.Cancel = True
         Me.Visible = False
     End Sub

@@ -140,6 +140,9 @@ Public Class FrmGPI
     ''' survive. Load runs once per instance, so a later Show does not re-read the device values.
     ''' </summary>
     Private Sub GPI_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        ' A modal dialog is only hidden by its close anyway; cancelling it would leave its owner
+        ' disabled under Mono.
+        If Me.Modal Then Exit Sub
         e.Cancel = True
         Me.Visible = False
     End Sub

@@ -41,6 +41,9 @@ Public Class FrmLogSetup
     ''' kept for the next opening.
     ''' </summary>
     Private Sub FrmLogSetup_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' A modal dialog is only hidden by its close anyway; cancelling it would leave its owner
+        ' disabled under Mono.
+        If Me.Modal Then Exit Sub
         '「×」ボタンや[Alt]+[F4]による終了を抑止します
         e.Cancel = True
         'Formを非表示にします

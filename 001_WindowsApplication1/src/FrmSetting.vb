@@ -237,6 +237,9 @@ Public Class FrmSetting
     End Sub
 
     Private Sub Setting_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        ' A modal dialog is only hidden by its close anyway; cancelling it would leave its owner
+        ' disabled under Mono.
+        If Me.Modal Then Exit Sub
         ' The close is cancelled and the form only hidden, so the same instance keeps its control
         ' values, and Close in OK and Cancel only hides it. Load runs only on first show, so
         ' InitGUI runs then and after Initialize.

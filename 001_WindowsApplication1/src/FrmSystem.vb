@@ -56,6 +56,9 @@ Public Class FrmSystem
     End Sub
 
     Private Sub FrmSystem_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' A modal dialog is only hidden by its close anyway; cancelling it would leave its owner
+        ' disabled under Mono.
+        If Me.Modal Then Exit Sub
         ' Every close request is cancelled, so Cancel and the title-bar close only hide this
         ' instance, which keeps its state for the next show.
         e.Cancel = True

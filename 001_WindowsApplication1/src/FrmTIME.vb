@@ -83,6 +83,9 @@ Public Class FrmTIME
     ''' survive between showings. Load does not run again, and the device bytes are not reread.
     ''' </summary>
     Private Sub TIME_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        ' A modal dialog is only hidden by its close anyway; cancelling it would leave its owner
+        ' disabled under Mono.
+        If Me.Modal Then Exit Sub
         e.Cancel = True
         Me.Visible = False
     End Sub
