@@ -174,6 +174,10 @@ static int ini_load(ini *f, const char *path)
                     f->crlf = 1;
             }
         }
+        /* A file the program wrote in Encoding.Default starts with a UTF-8
+         * byte order mark under Mono. */
+        if (f->n == 0 && strncmp(line, "\xEF\xBB\xBF", 3) == 0)
+            memmove(line, line + 3, strlen(line + 3) + 1);
         if (ini_insert(f, f->n, line) != 0)
             break;
     }
