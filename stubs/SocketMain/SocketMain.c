@@ -8,6 +8,7 @@
  *  - creates the named file mapping HT+"FM" and an (unmapped) X window titled
  *    HT that takes the program's WM_COPYDATA commands (conventions: see
  *    win32stub.h), and exits on WM_CLOSE or SIGTERM, removing the mapping;
+ *    it exits at once when a window titled HT is already there;
  *  - writes a "DATA" status block every 100 ms (SDI module, byte 1917 = 1, or
  *    TS module, 1917 = 2, when <IP> is listed in $SOCKETMAIN_TS_IPS), keeps the
  *    setup registers and answers SETUP, RTC_SET, *_INIT, ERROR_RESET,
@@ -154,6 +155,8 @@ static void set_reg(long k, long v)
     if (ts) {
         if (k == 16)
             blk[16] = (unsigned char)v;     /* selected input          */
+        if (k == 186 || k == 187)
+            blk[1721 + k] = (unsigned char)v; /* NTP on, offset: 1907-8 */
         return;
     }
     switch (k) {
@@ -518,6 +521,35 @@ static int listed_as_ts(const char *addr)
     return 0;
 }
 
+/* The real helper runs once per module: its argument names its mutex, and the
+ * program starts it again for a module whose helper already runs (View
+ * Modules).  Here a window already titled HT means another helper has it. */
+static int ignore_x_error(Display *d, XErrorEvent *ev)
+{
+    (void)d; (void)ev;
+    return 0;                               /* a window gone meanwhile   */
+}
+
+static int already_running(const char *title)
+{
+    Window root, parent, *kids = NULL;
+    unsigned int n = 0, i;
+    char *name;
+    int found = 0;
+    int (*prev)(Display *, XErrorEvent *) = XSetErrorHandler(ignore_x_error);
+    if (XQueryTree(dpy, DefaultRootWindow(dpy), &root, &parent, &kids, &n))
+        for (i = 0; i < n && !found; i++)
+            if (XFetchName(dpy, kids[i], &name) && name) {
+                found = !strcmp(name, title);
+                XFree(name);
+            }
+    if (kids)
+        XFree(kids);
+    XSync(dpy, False);
+    XSetErrorHandler(prev);
+    return found;
+}
+
 int main(int argc, char **argv)
 {
     struct sigaction sa;
@@ -539,6 +571,8 @@ int main(int argc, char **argv)
         fprintf(stderr, "SocketMain: cannot open display\n");
         return 1;
     }
+    if (already_running(argv[2]))
+        return 0;                           /* one helper per module     */
     if (!(shm = w32_create_mapping(map_name, MAP_SIZE))) {
         fprintf(stderr, "SocketMain: cannot create mapping %s\n", map_name);
         return 1;
