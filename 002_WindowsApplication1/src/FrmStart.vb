@@ -834,6 +834,7 @@ Public Class FrmStart
         If type = 1 Then
             If Not type_val = 1 Then
                 MsgBox("Select setting file for SDI")
+                Call ExitImportExport()
                 Exit Sub
             End If
             Cursor.Current = Cursors.WaitCursor
@@ -846,6 +847,7 @@ Public Class FrmStart
         Else
             If Not type_val = 2 Then
                 MsgBox("Select setting file for TS")
+                Call ExitImportExport()
                 Exit Sub
             End If
             Cursor.Current = Cursors.WaitCursor
