@@ -889,9 +889,9 @@ Partial Public Class FrmErrorSetup
         ' are passed to MsgBoxMultiLanguage.
         Msg(0) = "Error Settingの全ての設定を初期化しますか?"
         Msg(1) = "Are you sure you want to reset all settings on the Error Setting screen?"
-        MsgBoxMultiLanguage(Msg, MessageBoxButtons.YesNo, MessageBoxIcon.None, MessageBoxDefaultButton.Button2)
+        Result = MsgBoxMultiLanguage(Msg, MessageBoxButtons.YesNo, MessageBoxIcon.None, MessageBoxDefaultButton.Button2)
 
-        If Result = MsgBoxResult.Cancel Then
+        If Result = MsgBoxResult.No Then
             Exit Sub
         End If
 

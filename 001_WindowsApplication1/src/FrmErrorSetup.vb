@@ -2,10 +2,9 @@ Partial Public Class FrmErrorSetup
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' This sub has no Handles clause, so it runs on Load only when a handler is attached with
-    ''' AddHandler.
+    ''' Fills the controls from the module's current values when the form loads.
     ''' </summary>
-    Private Sub FrmErrorSetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmErrorSetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         InitGUI()
     End Sub
 
