@@ -155,7 +155,7 @@ Public Class FrmGPI
         'SEND
         BasStart_Main.SendStringDataMain(MakeGPISettingData, BasIniFunc.WindowName)
 
-        Me.Visible = False
+        Me.Close()
     End Sub
 
     Private Sub Btn_GPI_Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_GPI_Apply.Click
@@ -164,11 +164,11 @@ Public Class FrmGPI
     End Sub
 
     ''' <summary>
-    ''' Cancel only hides the form. The edited selections are not reverted and reappear the next
-    ''' time the form is shown.
+    ''' Cancel only closes the form and sends nothing; the edited selections are not reverted.
+    ''' Close, not a bare hide, so that a modal dialog ends and gives its owner back.
     ''' </summary>
     Private Sub Btn_GPI_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_GPI_Cancel.Click
-        Me.Visible = False
+        Me.Close()
     End Sub
 
     Private Sub Btn_GPI_Init_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

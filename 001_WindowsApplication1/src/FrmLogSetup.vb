@@ -16,8 +16,8 @@ Public Class FrmLogSetup
             Exit Sub
         End If
         LogSetup_Set()
-        ' Settings are applied before hiding, so OK does the same as Apply and then closes.
-        Visible = False
+        ' Settings are applied before closing, so OK does the same as Apply and then closes.
+        Close()
     End Sub
 
     Private Sub Btn_LogSetup_Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_LogSetup_Apply.Click
@@ -33,7 +33,7 @@ Public Class FrmLogSetup
     End Sub
 
     Private Sub Btn_LogSetup_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_LogSetup_Cancel.Click
-        Visible = False
+        Close()
     End Sub
 
     ''' <summary>
