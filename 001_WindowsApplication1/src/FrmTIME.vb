@@ -93,12 +93,7 @@ Public Class FrmTIME
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim TimeChange As String
 
-        Me.dateTimeModule.Text = Now.Year.ToString & "/" & _
-            Now.Month.ToString & "/" & _
-            Now.Day.ToString & " " & _
-            Now.Hour.ToString & ":" & _
-            Now.Minute.ToString & ":" & _
-            Now.Second.ToString
+        Me.dateTimeModule.Value = Now
 
         ' Reading Text back returns the picker's "yyyy/MM/dd HH:mm:ss" form, so the fields arrive
         ' zero-padded whatever the input was.
