@@ -33,7 +33,7 @@ Public Class SdiDialogTests
         Dim info As New ProcessStartInfo(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(SdiDialogTests).Assembly.Location), "SocketMain.exe"), ip & " """ & name & """") With {.UseShellExecute = False}
         info.EnvironmentVariables.Remove("SOCKETMAIN_TS_IPS")
         Dim p As Process = Process.Start(info)
-        Status(name, Function(b) b(0) = AscW("D"c))
+        Status(name, Function(b) b(0) = AscW("D"c))                      ' its first DATA block
         Return p
     End Function
 
@@ -73,7 +73,8 @@ Public Class SdiDialogTests
 
     ''' <summary>
     ''' Clicks a button of the SDI window (kept hidden in the tests, so through OnClick), lets answer
-    ''' work the dialog it opens, and checks that the dialog gave its owner back when it ended.
+    ''' work the dialog it opens, and checks that the dialog gave its owner back when it ended (under
+    ''' Mono a modal dialog that is only hidden leaves its owner disabled).
     ''' </summary>
     Private Shared Sub Open(ByVal button As Button, ByVal answer As Action(Of Form))
         Dim failure As Exception = Nothing
