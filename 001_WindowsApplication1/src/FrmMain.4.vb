@@ -693,9 +693,8 @@ Partial Public Class FrmMain
         Else
             AutoScrollFlag = 0
         End If
-        ' Saved under a fixed section name, unlike the panel lock, which uses a per-module
-        ' section.
-        WriteIniString("SDI Changeover Switcher_IniFile", "AutoScrollFlag", AutoScrollFlag, IniFile)
+        ' Saved in the module's own section, where INI_Read reads it, as the panel lock is.
+        WriteIniString(ModuleName & "_" & FrameName, "AutoScrollFlag", AutoScrollFlag, IniFile)
     End Sub
 #End Region
 
