@@ -1025,7 +1025,7 @@ Partial Class FrmMain
         Me.Lbl_ErrCount.ForeColor = System.Drawing.Color.White
         Me.Lbl_ErrCount.Location = New System.Drawing.Point(377, 54)
         Me.Lbl_ErrCount.Name = "Lbl_ErrCount"
-        Me.Lbl_ErrCount.Size = New System.Drawing.Size(70, 16)
+        Me.Lbl_ErrCount.Size = New System.Drawing.Size(70, 19)
         Me.Lbl_ErrCount.TabIndex = 16
         Me.Lbl_ErrCount.Text = "0"
         Me.Lbl_ErrCount.TextAlign = System.Drawing.ContentAlignment.MiddleRight
