@@ -180,7 +180,7 @@ Public Class SdiOperateTests
                        Assert.Equal("The logs are saved to " & file & ".", saved())
                        Dim lines() As String = IO.File.ReadAllLines(file)
                        Assert.Equal(3, lines.Length)
-                       Assert.StartsWith("""00002"",""" & Now.ToString("yyyy/MM/dd") & """,", lines(2))
+                       Assert.StartsWith("""00002"",""" & Now.ToString("yyyy'/'MM'/'dd") & """,", lines(2))
                        Assert.Contains(",""IN2"",", lines(2))
                        Dim question As Func(Of String) = UI.AnswerMessage("Yes")
                        SDI_Main.Btn_Log_Clear.PerformClick()
