@@ -297,7 +297,8 @@ ErrorHandler:
         dg.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         dg.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 
-        dg.RowTemplate.Height = 15
+        ' 17 is the least height in which Mono draws the 8 pt cell text.
+        dg.RowTemplate.Height = 17
         dg.AllowUserToResizeRows = False
         dg.CellBorderStyle = DataGridViewCellBorderStyle.Single
         dg.GridColor = System.Drawing.Color.Black      'グリッド色
@@ -332,6 +333,8 @@ ErrorHandler:
         dg.MultiSelect = False
 
         dg.Dock = System.Windows.Forms.DockStyle.Fill
+        ' Mono does not lay out the children of a DataGridView, so the fill is also given as a size.
+        dg.Size = datagridview1.ClientSize
 
         ' This is set last, once all columns exist. GetLogData and Dg_Add add nothing until it is
         ' 1.
