@@ -529,13 +529,6 @@ static void *open_mapping(const char *name)
     return h;
 }
 
-EXPORT void *OpenFileMappingA(int access, int inherit, const char *name)
-{
-    (void)access;
-    (void)inherit;
-    return open_mapping(name);
-}
-
 EXPORT void *OpenFileMapping(int access, int inherit, const char *name)
 {
     (void)access;
@@ -763,12 +756,6 @@ static void *find_window(const char *title)
     return (void *)(uintptr_t)w;
 }
 
-EXPORT void *FindWindowA(const char *cls, const char *title)
-{
-    (void)cls;
-    return find_window(title);
-}
-
 EXPORT void *FindWindow(const char *cls, const char *title)
 {
     (void)cls;
@@ -880,9 +867,10 @@ static int send_close(Window w, int timeout)
 
 /* One function serves both overloads the program declares: lParam is a
  * COPYDATASTRUCT* for WM_COPYDATA and an int* otherwise. */
-static int send_message(void *hwnd, int msg, void *lparam)
+EXPORT int SendMessage(void *hwnd, int msg, intptr_t wparam, void *lparam)
 {
     Window w = (Window)(uintptr_t)hwnd;
+    (void)wparam;
     if (!w)
         return 0;
     if (msg == W32_WM_COPYDATA)
@@ -892,22 +880,14 @@ static int send_message(void *hwnd, int msg, void *lparam)
     return 0;
 }
 
-EXPORT int SendMessageA(void *hwnd, int msg, intptr_t wparam, void *lparam)
-{
-    (void)wparam;
-    return send_message(hwnd, msg, lparam);
-}
-
-EXPORT int SendMessage(void *hwnd, int msg, intptr_t wparam, void *lparam)
-{
-    (void)wparam;
-    return send_message(hwnd, msg, lparam);
-}
-
-static int send_message_timeout(void *hwnd, int msg, intptr_t *result,
-                                int timeout)
+EXPORT int SendMessageTimeout(void *hwnd, int msg, intptr_t wparam,
+                              void *lparam, int flags, int timeout,
+                              intptr_t *result)
 {
     Window w = (Window)(uintptr_t)hwnd;
+    (void)wparam;
+    (void)lparam;
+    (void)flags;
     if (result)
         *result = 0;
     if (!w)
@@ -915,26 +895,6 @@ static int send_message_timeout(void *hwnd, int msg, intptr_t *result,
     if (msg == W32_WM_CLOSE)
         return send_close(w, timeout);
     return 0;
-}
-
-EXPORT int SendMessageTimeoutA(void *hwnd, int msg, intptr_t wparam,
-                               void *lparam, int flags, int timeout,
-                               intptr_t *result)
-{
-    (void)wparam;
-    (void)lparam;
-    (void)flags;
-    return send_message_timeout(hwnd, msg, result, timeout);
-}
-
-EXPORT int SendMessageTimeout(void *hwnd, int msg, intptr_t wparam,
-                              void *lparam, int flags, int timeout,
-                              intptr_t *result)
-{
-    (void)wparam;
-    (void)lparam;
-    (void)flags;
-    return send_message_timeout(hwnd, msg, result, timeout);
 }
 
 /* The _NET_WM_PID of the window (0 when it has none: Mono's WinForms windows
@@ -962,3 +922,10 @@ EXPORT int GetWindowThreadProcessId(void *hwnd, int *pid)
         *pid = result;
     return result;
 }
+
+/* The ANSI names of the same functions. */
+EXPORT void *OpenFileMappingA(int, int, const char *) __attribute__((alias("OpenFileMapping")));
+EXPORT void *FindWindowA(const char *, const char *) __attribute__((alias("FindWindow")));
+EXPORT int SendMessageA(void *, int, intptr_t, void *) __attribute__((alias("SendMessage")));
+EXPORT int SendMessageTimeoutA(void *, int, intptr_t, void *, int, int, intptr_t *)
+    __attribute__((alias("SendMessageTimeout")));
