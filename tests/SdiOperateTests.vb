@@ -76,6 +76,30 @@ Public Class SdiOperateTests
         Return CType(indicator.Image, Drawing.Bitmap).GetPixel(6, 6).ToArgb()
     End Function
 
+    ''' <summary>
+    ''' Clicks Open and picks the file in Mono's file dialog, answering Yes first when rows are
+    ''' shown; for a refused file, answers the message that follows and returns its text.
+    ''' </summary>
+    Private Shared Function OpenLog(ByVal file As String, Optional ByVal refused As Boolean = False) As Func(Of String)
+        Dim message As Func(Of String) = Nothing
+        Dim pick As Action(Of Form) = Sub(dialog)
+                                          Dim fields As Type = GetType(FileDialog)
+                                          CType(fields.GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(SDI_Main.OpenFileDialog1), ComboBox).Text = file
+                                          If refused Then message = UI.AnswerMessage("OK")
+                                          CType(fields.GetField("openSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(SDI_Main.OpenFileDialog1), Button).PerformClick()
+                                      End Sub
+        If CInt(Row_index) <> 0 Then
+            UI.WhenShown(Sub(box)
+                             UI.WhenShown(pick)
+                             UI.ClickButton(box, "Yes")
+                         End Sub)
+        Else
+            UI.WhenShown(pick)
+        End If
+        SDI_Main.Btn_Log_Open.PerformClick()
+        Return Function() message()
+    End Function
+
     <Fact>
     Public Sub StartWritesTheIniDefaultsAndTheWindowShowsTheModulesStatus()
         UI.Run(Sub()
@@ -126,6 +150,8 @@ Public Class SdiOperateTests
                        Poll(Function() SDI_Main.Btn_Mode.Text = "Auto")
                        Assert.Equal(Drawing.Color.Lime, SDI_Main.Btn_IN2.BackColor)
                        Assert.Equal(7D, SDI_Main.IN2_Nud_MemoryPosition.Value)
+                       ' Mono draws right-aligned text under the spin buttons, which hid short values.
+                       Assert.NotEqual(HorizontalAlignment.Right, SDI_Main.IN2_Nud_MemoryPosition.TextAlign)
 
                        ' Line mode: the position goes out as low and high byte and comes back.
                        helper.StandardInput.WriteLine("set 1064 1")
@@ -187,9 +213,20 @@ Public Class SdiOperateTests
                        Assert.Equal("The logs will be cleared. Are you sure?", question())
                        Assert.Equal(0, CInt(Row_index))
 
+                       ' A saved log longer than the grid stays at its start with AutoScroll
+                       ' unticked and opens at its end with it ticked.
+                       Dim grid As DataGridView = SDI_Main.DataGridView1.Controls.OfType(Of DataGridView)().First()
+                       Dim longLog As String = IO.Path.Combine(CSV_Dir, "long.csv")
+                       IO.File.WriteAllLines(longLog, {""}.Concat(Enumerable.Repeat(lines(2), 60)))
                        SDI_Main.Chk_AutoScroll.Checked = False
                        Assert.Equal(0, BasIniFunc.GetIniInt("T1_TF", "AutoScrollFlag", IniFile))
+                       OpenLog(longLog)
+                       Assert.Equal(60, CInt(Row_index))
+                       Assert.True(grid.GetRowDisplayRectangle(0, True).Height > 0)
                        SDI_Main.Chk_AutoScroll.Checked = True
+                       OpenLog(longLog)
+                       Assert.Equal(0, grid.GetRowDisplayRectangle(0, True).Height)
+                       Assert.True(grid.GetRowDisplayRectangle(59, True).Height > 0)
                    Finally
                        Disconnect(helper)
                    End Try

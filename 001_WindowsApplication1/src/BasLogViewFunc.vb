@@ -530,6 +530,8 @@ ErrorHandler:
         dg.Rows.Add(Value)
         If AutoScrollFlag Then
             dg.FirstDisplayedScrollingRowIndex = dg.Rows.Count - 1
+            ' Mono only stores the index above; making the new row current scrolls it into view.
+            dg.CurrentCell = dg.Rows(dg.Rows.Count - 1).Cells(0)
         End If
         For num As Integer = 3 To Value.Length - 1
 
@@ -592,6 +594,8 @@ ErrorHandler:
         dg.Rows.Add(Value)
         If AutoScrollFlag Then
             dg.FirstDisplayedScrollingRowIndex = dg.Rows.Count - 1
+            ' Mono only stores the index above; making the new row current scrolls it into view.
+            dg.CurrentCell = dg.Rows(dg.Rows.Count - 1).Cells(0)
         End If
         For num As Integer = 3 To LogEventBuff.Length - 1
             If Value(num) = "NG" Then

@@ -532,7 +532,7 @@ Partial Class FrmMain
         Me.IN1_Nud_MemoryPosition.Name = "IN1_Nud_MemoryPosition"
         Me.IN1_Nud_MemoryPosition.Size = New System.Drawing.Size(81, 28)
         Me.IN1_Nud_MemoryPosition.TabIndex = 5
-        Me.IN1_Nud_MemoryPosition.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.IN1_Nud_MemoryPosition.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.IN1_Nud_MemoryPosition.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'MemoryPositionError1
@@ -1734,7 +1734,7 @@ Partial Class FrmMain
         Me.IN2_Nud_MemoryPosition.Name = "IN2_Nud_MemoryPosition"
         Me.IN2_Nud_MemoryPosition.Size = New System.Drawing.Size(81, 28)
         Me.IN2_Nud_MemoryPosition.TabIndex = 6
-        Me.IN2_Nud_MemoryPosition.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.IN2_Nud_MemoryPosition.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.IN2_Nud_MemoryPosition.Value = New Decimal(New Integer() {2, 0, 0, 0})
         '
         'MemoryPositionError2
