@@ -54,7 +54,9 @@ Public Class ManagerJobTests
     <Fact>
     Public Sub FrameIsRenamedThroughEditAndDeletedAfterYesEachSaved()
         UI.Run(Sub()
-                   Dim manager As FrmStart = OpenManager("FA:", "FB:")
+                   Dim ini As String = SettingFile("80SDICS.ini")
+                   IO.File.WriteAllText(ini, "[MA_FA]" & vbCrLf & "MaxLogEvent=500" & vbCrLf)
+                   Dim manager As FrmStart = OpenManager("FA:MA/1/127.0.0.9", "FB:")
                    manager.TreeView_FrameAndModules.SelectedNode = manager.TreeView_FrameAndModules.Nodes(0)
                    UI.WhenShown(Sub(dlg)
                                     CType(dlg, AddFrameDialog).tbFrameName.Text = "FZ"
@@ -63,6 +65,8 @@ Public Class ManagerJobTests
                    manager.EditToolStripMenuItem.PerformClick()
                    Assert.Equal("FZ", manager.TreeView_FrameAndModules.Nodes(0).Text)
                    Assert.Contains("<name>FZ</name>", IO.File.ReadAllText(SettingFile("Setting.xml")))
+                   Assert.Equal(500, BasIniFunc.GetPrivateProfileInt("MA_FZ", "MaxLogEvent", -1, ini))
+                   Assert.Equal(-1, BasIniFunc.GetPrivateProfileInt("MA_FA", "MaxLogEvent", -1, ini))
 
                    Dim message = UI.AnswerMessage("No")
                    manager.btnDelFrame.PerformClick()

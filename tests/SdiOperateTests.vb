@@ -227,6 +227,14 @@ Public Class SdiOperateTests
                        OpenLog(longLog)
                        Assert.Equal(0, grid.GetRowDisplayRectangle(0, True).Height)
                        Assert.True(grid.GetRowDisplayRectangle(59, True).Height > 0)
+
+                       ' A file without 50 columns is refused and leaves nothing to save.
+                       Dim badLog As String = IO.Path.Combine(CSV_Dir, "bad.csv")
+                       IO.File.WriteAllLines(badLog, {"", "00001,IN1"})
+                       Dim refused = OpenLog(badLog, True)
+                       Assert.Contains("does not match the 80SDICS CSV file format", refused())
+                       Assert.False(SDI_Main.Btn_Log_SAVE.Enabled)
+                       Assert.False(Log_Open)
                    Finally
                        Disconnect(helper)
                    End Try

@@ -117,8 +117,13 @@ Public Class ViewAndSettingTests
                        Assert.Equal(1, SettingImportExport.GetIniInt("SDI_Common", "FunctionMode", sdiFile))  ' the helper's Manual
 
                        SettingImportExport.WriteIniInt("SDI_GPI", "GPI01_1", 3, sdiFile)
+                       SettingImportExport.WriteIniInt("SDI_Time", "Offset", 9, sdiFile)
                        RunMenu(manager, 0, manager.ImportToolStripMenuItem, manager.OpenFileDialog1, sdiFile)
                        Assert.True(WaitFor(Function() Status(SdiTitle, 1024 + &H66) = 3))
+                       ' The offset comes back as it was imported.
+                       IO.File.Delete(sdiFile & "2")
+                       RunMenu(manager, 0, manager.ExportToolStripMenuItem, manager.SaveFileDialog1, sdiFile & "2")
+                       Assert.Equal(9, SettingImportExport.GetIniInt("SDI_Time", "Offset", sdiFile & "2"))
 
                        SettingImportExport.WriteIniInt("Common", "Module_Type", 2, tsFile)
                        SettingImportExport.WriteIniInt("TS_GPI", "GPI1", 513, tsFile)

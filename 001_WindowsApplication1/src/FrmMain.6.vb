@@ -104,6 +104,8 @@ Partial Public Class FrmMain
                     Cursor = Cursors.Default
                     st_line.Close()
                     SDI_Main.Btn_Log_Clear.Enabled = True
+                    Btn_Log_SAVE.Enabled = False
+                    Log_Open = False
                     Exit Sub
                 End If
                 AddLogLine(buffer)

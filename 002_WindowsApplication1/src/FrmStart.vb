@@ -580,6 +580,8 @@ Public Class FrmStart
                         ' the old frame name is still stored, because after the rename that title
                         ' can no longer be built.
                         Call CheckAndKillProcess(moduleModuleName)
+                        ' The module's settings move to the section under the new frame name.
+                        RenameSectionName(FrameInfos(frameNode.Index).modules(i).type, FrameInfos(frameNode.Index).modules(i).name & "_" & FrameInfos(frameNode.Index).name, FrameInfos(frameNode.Index).modules(i).name & "_" & addFrame.tbFrameName.Text)
                     Next
                 End If
 

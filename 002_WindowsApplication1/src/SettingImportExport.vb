@@ -480,8 +480,7 @@ Module SettingImportExport
         Dim TempInt As Integer
 
         ' Offset is saved as the byte minus 24, so a byte of 33 is written as 9 and a byte of 15
-        ' as -9. SendSDITimeSettingData sends the INI value unchanged as SETUP 252, without adding
-        ' 24 back.
+        ' as -9. SendSDITimeSettingData adds the 24 back before sending it as SETUP 252.
         TempInt = 24 - Data_Byte(1908)
         TempInt = TempInt * -1
         WriteIniInt("SDI_Time", "Offset", TempInt, INIFileName)
@@ -781,8 +780,8 @@ Module SettingImportExport
     End Sub
 
     ''' <summary>
-    ''' Sends the clock, the offset and the NTP settings in one message. The offset goes out as read
-    ''' from the file, with no range check.
+    ''' Sends the clock, the offset and the NTP settings in one message. The offset goes out in the
+    ''' register's form, the file's value plus 24, with no range check.
     ''' </summary>
     Public Sub SendSDITimeSettingData(ByVal IniFileName As String, ByVal WindowName As String)
         Dim StrMsg As String
@@ -809,7 +808,7 @@ Module SettingImportExport
                   "," & Now.Second.ToString
 
         StrMsg = "RTC_SET, " & StrDate & vbCrLf
-        StrMsg = StrMsg + "SETUP,252," & SM_Adj & vbCrLf
+        StrMsg = StrMsg + "SETUP,252," & (SM_Adj + 24) & vbCrLf
         ' The four NTP address bytes are sent only when synchronisation is on.
         ' SendTSTimeSettingData sends them in both cases.
         If SM_NTP <> 0 Then

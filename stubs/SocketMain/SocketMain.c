@@ -48,6 +48,7 @@ static unsigned char pend[MAX_PEND][32];
 static int npend;
 static int out_mode = OUT_DATA;
 static double out_until;
+static double next_tick;            /* when the next DATA block is due      */
 static unsigned char last_state[32];
 static int have_last, prev_sel_ng, log_now;
 static double next_time_log;
@@ -340,7 +341,7 @@ static void write_llog(double now)
     memcpy(tmp + 16, logs, 32 * nlogs);
     put_block("LLOG", tmp + 4, 12 + 32 * nlogs);
     out_mode = OUT_LLOG;                    /* held for the 50 ms poll   */
-    out_until = now + 0.5;
+    out_until = next_tick = now + 0.1;      /* one DATA period, then DATA */
 }
 
 /* ---- the 100 ms tick ---------------------------------------------------- */
@@ -429,7 +430,7 @@ static void command(char *s, double now)
     } else if (!strcmp(s, "SYSTEM_RESET")) {
         npend = 0;
         out_mode = OUT_RESET;
-        out_until = now + 2.0;
+        out_until = now + 6.0;              /* past the 5 s link timeout */
         memset(shm, 0, 4);
     }
     /* SNMP_OPTION_CODE: the licence is always refused (811 bit0 stays 0);
@@ -555,7 +556,7 @@ int main(int argc, char **argv)
     struct sigaction sa;
     struct pollfd pf[2];
     int stdin_open = 1, timeout;
-    double next_tick, now;
+    double now;
     XEvent ev;
     char *text;
 
