@@ -83,10 +83,8 @@ Public Class SdiOperateTests
     Private Shared Function OpenLog(ByVal file As String, Optional ByVal refused As Boolean = False) As Func(Of String)
         Dim message As Func(Of String) = Nothing
         Dim pick As Action(Of Form) = Sub(dialog)
-                                          Dim fields As Type = GetType(FileDialog)
-                                          CType(fields.GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(SDI_Main.OpenFileDialog1), ComboBox).Text = file
                                           If refused Then message = UI.AnswerMessage("OK")
-                                          CType(fields.GetField("openSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(SDI_Main.OpenFileDialog1), Button).PerformClick()
+                                          UI.PickFile(SDI_Main.OpenFileDialog1, file)
                                       End Sub
         If CInt(Row_index) <> 0 Then
             UI.WhenShown(Sub(box)

@@ -68,6 +68,13 @@ Friend Module UI
         Next
     End Sub
 
+    ''' <summary>Types the file name into Mono's file dialog and clicks its Open or Save button.</summary>
+    Public Sub PickFile(ByVal dialog As FileDialog, ByVal fileName As String)
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = fileName
+        CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+    End Sub
+
     ''' <summary>Answers the next message box with the button named, and returns its text.</summary>
     Public Function AnswerMessage(ByVal button As String) As Func(Of String)
         Dim seen As String = Nothing

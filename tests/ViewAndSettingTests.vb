@@ -59,10 +59,8 @@ Public Class ViewAndSettingTests
         Dim message As Func(Of String) = Nothing
         manager.TreeView_FrameAndModules.SelectedNode = manager.TreeView_FrameAndModules.Nodes(0).Nodes(moduleIndex)
         UI.WhenShown(Sub(form)
-                         Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
-                         CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = fileName
                          If answerMessage Then message = UI.AnswerMessage("OK")
-                         CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+                         UI.PickFile(dialog, fileName)
                      End Sub)
         item.PerformClick()
         Return message
