@@ -60,14 +60,20 @@ Module BasIP_SetFunc
         MY_SET1 = WindowsApplication1.BasStart_Main.IP.Txt_My_SM.Text
         MY_SET2 = WindowsApplication1.BasStart_Main.IP.Txt_My_GW.Text
 
-        ' Each field is expected to hold at least four dot-separated parts, because indexes 0 to 3
-        ' are read below without a length check. Any parts after the fourth are ignored.
+        ' A field with fewer than four dot-separated parts is given out-of-range octets, so the
+        ' check below reports it. Any parts after the fourth are ignored.
         Dim IP_OCT0() As String = Split(IP_SET0, ".")
         Dim IP_OCT1() As String = Split(IP_SET1, ".")
         Dim IP_OCT2() As String = Split(IP_SET2, ".")
         Dim IP_OCT3() As String = Split(IP_SET3, ".")
         Dim MY_OCT() As String = Split(MY_SET1, ".")
         Dim GW_OCT() As String = Split(MY_SET2, ".")
+        If UBound(IP_OCT0) < 3 Then IP_OCT0 = New String() {"-1", "-1", "-1", "-1"}
+        If UBound(IP_OCT1) < 3 Then IP_OCT1 = New String() {"-1", "-1", "-1", "-1"}
+        If UBound(IP_OCT2) < 3 Then IP_OCT2 = New String() {"-1", "-1", "-1", "-1"}
+        If UBound(IP_OCT3) < 3 Then IP_OCT3 = New String() {"-1", "-1", "-1", "-1"}
+        If UBound(MY_OCT) < 3 Then MY_OCT = New String() {"-1", "-1", "-1", "-1"}
+        If UBound(GW_OCT) < 3 Then GW_OCT = New String() {"-1", "-1", "-1", "-1"}
 
         Dim IP_Adr0(4) As String
         Dim IP_Adr1(4) As String
@@ -106,28 +112,28 @@ Module BasIP_SetFunc
 
         ' On an out-of-range octet, the box is restored to the address loaded from the INI file in
         ' IP_Init, and its normalized form is not saved.
-        If (IP_Adr0(0) > 255) Or (IP_Adr0(1) > 255) Or (IP_Adr0(2) > 255) Or (IP_Adr0(3) > 255) Then
+        If (IP_Adr0(0) > 255) Or (IP_Adr0(1) > 255) Or (IP_Adr0(2) > 255) Or (IP_Adr0(3) > 255) Or (IP_Adr0(0) < 0) Or (IP_Adr0(1) < 0) Or (IP_Adr0(2) < 0) Or (IP_Adr0(3) < 0) Then
             MsgBox("【入力エラー】IPアドレス設定値" & vbCr & vbCr & _
             "この値は設定範囲外です。" & vbCr & _
             "設定範囲は、0～255です。", MsgBoxStyle.Exclamation, "TSS-6200")
             WindowsApplication1.BasStart_Main.IP.Txt_IP_ADR0.Text = WindowsApplication1.BasStart_Main.UserIP_Adr(0)
             WindowsApplication1.BasStart_Main.TX_Error = 1
         End If
-        If (IP_Adr1(0) > 255) Or (IP_Adr1(1) > 255) Or (IP_Adr1(2) > 255) Or (IP_Adr1(3) > 255) Then
+        If (IP_Adr1(0) > 255) Or (IP_Adr1(1) > 255) Or (IP_Adr1(2) > 255) Or (IP_Adr1(3) > 255) Or (IP_Adr1(0) < 0) Or (IP_Adr1(1) < 0) Or (IP_Adr1(2) < 0) Or (IP_Adr1(3) < 0) Then
             MsgBox("【入力エラー】IPアドレス設定値" & vbCr & vbCr & _
             "この値は設定範囲外です。" & vbCr & _
             "設定範囲は、0～255です。", MsgBoxStyle.Exclamation, "TSS-6200")
             WindowsApplication1.BasStart_Main.IP.Txt_IP_ADR1.Text = WindowsApplication1.BasStart_Main.UserIP_Adr(1)
             WindowsApplication1.BasStart_Main.TX_Error = 1
         End If
-        If (IP_Adr2(0) > 255) Or (IP_Adr2(1) > 255) Or (IP_Adr2(2) > 255) Or (IP_Adr2(3) > 255) Then
+        If (IP_Adr2(0) > 255) Or (IP_Adr2(1) > 255) Or (IP_Adr2(2) > 255) Or (IP_Adr2(3) > 255) Or (IP_Adr2(0) < 0) Or (IP_Adr2(1) < 0) Or (IP_Adr2(2) < 0) Or (IP_Adr2(3) < 0) Then
             MsgBox("【入力エラー】IPアドレス設定値" & vbCr & vbCr & _
             "この値は設定範囲外です。" & vbCr & _
             "設定範囲は、0～255です。", MsgBoxStyle.Exclamation, "TSS-6200")
             WindowsApplication1.BasStart_Main.IP.Txt_IP_ADR2.Text = WindowsApplication1.BasStart_Main.UserIP_Adr(2)
             WindowsApplication1.BasStart_Main.TX_Error = 1
         End If
-        If (IP_Adr3(0) > 255) Or (IP_Adr3(1) > 255) Or (IP_Adr3(2) > 255) Or (IP_Adr3(3) > 255) Then
+        If (IP_Adr3(0) > 255) Or (IP_Adr3(1) > 255) Or (IP_Adr3(2) > 255) Or (IP_Adr3(3) > 255) Or (IP_Adr3(0) < 0) Or (IP_Adr3(1) < 0) Or (IP_Adr3(2) < 0) Or (IP_Adr3(3) < 0) Then
             MsgBox("【入力エラー】IPアドレス設定値" & vbCr & vbCr & _
                     "この値は設定範囲外です。" & vbCr & _
                     "設定範囲は、0～255です。", MsgBoxStyle.Exclamation, "TSS-6200")
@@ -137,7 +143,7 @@ Module BasIP_SetFunc
 
         ' The subnet mask and gateway roll back to the snapshot taken in IP_Init, in both the text
         ' box and the working value.
-        If (My_Adr(0) > 255) Or (My_Adr(1) > 255) Or (My_Adr(2) > 255) Or (My_Adr(3) > 255) Then
+        If (My_Adr(0) > 255) Or (My_Adr(1) > 255) Or (My_Adr(2) > 255) Or (My_Adr(3) > 255) Or (My_Adr(0) < 0) Or (My_Adr(1) < 0) Or (My_Adr(2) < 0) Or (My_Adr(3) < 0) Then
             MsgBox("【入力エラー】IPアドレス設定値" & vbCr & vbCr & _
             "この値は設定範囲外です。" & vbCr & _
             "設定範囲は、0～255です。", MsgBoxStyle.Exclamation, "TSS-6200")
@@ -146,7 +152,7 @@ Module BasIP_SetFunc
             WindowsApplication1.BasStart_Main.TX_Error = 1
         End If
 
-        If (GW_Adr(0) > 255) Or (GW_Adr(1) > 255) Or (GW_Adr(2) > 255) Or (GW_Adr(3) > 255) Then
+        If (GW_Adr(0) > 255) Or (GW_Adr(1) > 255) Or (GW_Adr(2) > 255) Or (GW_Adr(3) > 255) Or (GW_Adr(0) < 0) Or (GW_Adr(1) < 0) Or (GW_Adr(2) < 0) Or (GW_Adr(3) < 0) Then
             MsgBox("【入力エラー】IPアドレス設定値" & vbCr & vbCr & _
             "この値は設定範囲外です。" & vbCr & _
             "設定範囲は、0～255です。", MsgBoxStyle.Exclamation, "TSS-6200")
@@ -172,13 +178,13 @@ Module BasIP_SetFunc
 
             ' どのボタンが押されたかチェック
             If BtnIP_Chk(0).Checked = True Then
-                WindowsApplication1.BasStart_Main.MY_IP = TxtIP_Chk(0).Text
+                WindowsApplication1.BasStart_Main.MY_IP = TempStr_IP_Adress(0)
             ElseIf BtnIP_Chk(1).Checked = True Then
-                WindowsApplication1.BasStart_Main.MY_IP = TxtIP_Chk(1).Text
+                WindowsApplication1.BasStart_Main.MY_IP = TempStr_IP_Adress(1)
             ElseIf BtnIP_Chk(2).Checked = True Then
-                WindowsApplication1.BasStart_Main.MY_IP = TxtIP_Chk(2).Text
+                WindowsApplication1.BasStart_Main.MY_IP = TempStr_IP_Adress(2)
             Else
-                WindowsApplication1.BasStart_Main.MY_IP = TxtIP_Chk(3).Text
+                WindowsApplication1.BasStart_Main.MY_IP = TempStr_IP_Adress(3)
             End If
 
         End If
