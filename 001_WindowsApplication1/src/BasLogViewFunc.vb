@@ -291,7 +291,7 @@ ErrorHandler:
             .BackColor = Color.MediumPurple
             .ForeColor = Color.White
             .Font = New Font(dg.Font, FontStyle.Bold)
-            .Font = New Font(dg.Font.Size & "", 8)
+            .Font = New Font(dg.Font.FontFamily, 8, FontStyle.Bold)
         End With
         dg.ColumnHeadersBorderStyle = DataGridViewHeaderBorderStyle.Single
         dg.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
@@ -867,7 +867,8 @@ ErrorHandler:
                 ' rewritten from LOG_CSV.
                 If (Log_Open = False) Then
                     Dim okDelete As Boolean = True
-                    If File.Exists(CsvFileName) Then
+                    CsvSaveOK = 0
+                    If File.Exists(CsvFileName) AndAlso File.Exists(TempFileName) Then
                         Try
                             ' File.Copy does not overwrite, so an existing target is deleted
                             ' first. If the delete fails, the copy is skipped and the save is
