@@ -82,7 +82,8 @@ L0:
     End Sub
 
     ''' <summary>
-    ''' Asks for confirmation, then writes default values for six keys and reloads the settings.
+    ''' Asks for confirmation, then writes default values for five keys, writes CSV_Dir back with its
+    ''' current value, and reloads the settings.
     ''' Keys not written here keep their values in the file.
     ''' </summary>
     Public Sub Initialize()
@@ -110,7 +111,7 @@ L0:
         WriteIniString("80SDICS_IniFile", "AutoScrollFlag", "1", BasStart_Main.IniFile)
         WriteIniString("80SDICS_IniFile", "AutoSave", "1", BasStart_Main.IniFile)
         WriteIniString("80SDICS_IniFile", "ConnectionSave", "0", BasStart_Main.IniFile)
-        WriteIniString("80SDICS_IniFile", "CSV_Dir", BasIniFunc.GetAppPath(), BasStart_Main.IniFile)
+        WriteIniString("80SDICS_IniFile", "CSV_Dir", GetIni("80SDICS_IniFile", "CSV_Dir", BasIniFunc.GetAppPath(), BasStart_Main.IniFile), BasStart_Main.IniFile)
         WriteIniString("80SDICS_IniFile", "LogEventTrgBuff", CStr(15), BasStart_Main.IniFile)
         ' Must come after the writes so the reread picks up the defaults just stored.
         INI_Read()
