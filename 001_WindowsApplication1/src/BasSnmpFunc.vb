@@ -337,25 +337,25 @@ Module BasSnmpFunc
         ' Each octet text is compared with 255 as a number. All four addresses are checked rather
         ' than stopping at the first bad one, so every bad box is reported and restored in a
         ' single call.
-        If HEX_BIT1(0) > 255 Or HEX_BIT1(1) > 255 Or HEX_BIT1(2) > 255 Or HEX_BIT1(3) > 255 Then
+        If TrapIpInvalid(HEX_BIT1) Then
             MsgBox("Invalid Trap IP(1). Input correct IP Address", MsgBoxStyle.Exclamation, "SDI Changeover Switcher")
             SNMP.Txt_Trap1.Text = Old_SNMP_IP1
             TX_Error = 1
         End If
         '
-        If HEX_BIT2(0) > 255 Or HEX_BIT2(1) > 255 Or HEX_BIT2(2) > 255 Or HEX_BIT2(3) > 255 Then
+        If TrapIpInvalid(HEX_BIT2) Then
             MsgBox("Invalid Trap IP(2). Input correct IP Address", MsgBoxStyle.Exclamation, "SDI Changeover Switcher")
             SNMP.Txt_Trap2.Text = Old_SNMP_IP2
             TX_Error = 1
         End If
         '
-        If HEX_BIT3(0) > 255 Or HEX_BIT3(1) > 255 Or HEX_BIT3(2) > 255 Or HEX_BIT3(3) > 255 Then
+        If TrapIpInvalid(HEX_BIT3) Then
             MsgBox("Invalid Trap IP(3). Input correct IP Address", MsgBoxStyle.Exclamation, "SDI Changeover Switcher")
             SNMP.Txt_Trap3.Text = Old_SNMP_IP3
             TX_Error = 1
         End If
         '
-        If HEX_BIT4(0) > 255 Or HEX_BIT4(1) > 255 Or HEX_BIT4(2) > 255 Or HEX_BIT4(3) > 255 Then
+        If TrapIpInvalid(HEX_BIT4) Then
             MsgBox("Invalid Trap IP(4). Input correct IP Address", MsgBoxStyle.Exclamation, "SDI Changeover Switcher")
             SNMP.Txt_Trap4.Text = Old_SNMP_IP4
             TX_Error = 1
@@ -510,5 +510,15 @@ Module BasSnmpFunc
             Cmd = ""
         End If
         Return Cmd
+    End Function
+
+    Private Function TrapIpInvalid(ByVal parts() As String) As Boolean
+        If parts.Length < 4 Then Return True
+        Dim i As Integer
+        For i = 0 To 3
+            If Not IsNumeric(parts(i)) Then Return True
+            If CDbl(parts(i)) > 255 Or CDbl(parts(i)) < 0 Then Return True
+        Next
+        Return False
     End Function
 End Module
