@@ -437,6 +437,7 @@ Module BasStart_Main
     Public CLOSE_FLAG As Boolean
 
     Public lngWnP As Integer
+    Private MyWndProcDelegate As D_MyWndProc
 
 
     <STAThread()> _
@@ -698,7 +699,8 @@ Module BasStart_Main
         lngWnP = GetWindowLong(hwnd, GWL_WNDPROC)
         ' Window handles and procedure addresses are carried as Integer here, which holds only
         ' when the process runs as 32-bit.
-        SetWindowLong(hwnd, GWL_WNDPROC, AddressOf MyWndProc)
+        MyWndProcDelegate = AddressOf MyWndProc
+        SetWindowLong(hwnd, GWL_WNDPROC, MyWndProcDelegate)
     End Sub
 
     Public Sub End_MyWndProc(ByVal hwnd As Integer)
@@ -932,12 +934,12 @@ Module BasStart_Main
         Dim szTimeData As String
         Dim szCmd As String
         '*********************
-        OffsetValue = BasIniFunc.GetPrivateProfileInt("Time", "Offset", 0, IniFileName)
-        NTPSynchro = BasIniFunc.GetPrivateProfileInt("Time", "SynchronizeWithNTP", 0, IniFileName)
-        NTPIP1 = BasIniFunc.GetPrivateProfileInt("Time", "NTPIP1", 0, IniFileName)
-        NTPIP2 = BasIniFunc.GetPrivateProfileInt("Time", "NTPIP2", 0, IniFileName)
-        NTPIP3 = BasIniFunc.GetPrivateProfileInt("Time", "NTPIP3", 0, IniFileName)
-        NTPIP4 = BasIniFunc.GetPrivateProfileInt("Time", "NTPIP4", 0, IniFileName)
+        OffsetValue = BasIniFunc.GetPrivateProfileInt("SDI_Time", "Offset", 0, IniFileName)
+        NTPSynchro = BasIniFunc.GetPrivateProfileInt("SDI_Time", "SynchronizeWithNTP", 0, IniFileName)
+        NTPIP1 = BasIniFunc.GetPrivateProfileInt("SDI_Time", "NTPIP1", 0, IniFileName)
+        NTPIP2 = BasIniFunc.GetPrivateProfileInt("SDI_Time", "NTPIP2", 0, IniFileName)
+        NTPIP3 = BasIniFunc.GetPrivateProfileInt("SDI_Time", "NTPIP3", 0, IniFileName)
+        NTPIP4 = BasIniFunc.GetPrivateProfileInt("SDI_Time", "NTPIP4", 0, IniFileName)
         '*************
         szTimeData = Now.Year.ToString & "," & Now.Month.ToString & "," & Now.Day.ToString & "," & Now.Hour.ToString & "," & Now.Minute.ToString & "," & Now.Second.ToString
         szCmd = "RTC_SET, " & szTimeData & vbCrLf
