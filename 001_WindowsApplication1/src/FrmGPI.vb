@@ -380,9 +380,9 @@ Public Class FrmGPI
         ' bits of the input index. Example: input 5 on an Out port gives 1 + (20 And 252) = 21.
         BasStart_Main.Init_Byte(102) = BasStart_Main.Init_Byte(102) + ((SelectedFunctionIN(0) << 2) And &HFC)
         ' Addition binds tighter than the shift, so the whole parenthesised sum is shifted left
-        ' one bit and then masked to a byte. With an input index below 128 this is just the output
+        ' one bit and then masked to a byte. With an input index below 64 this is just the output
         ' index doubled, so output 3 gives 6.
-        BasStart_Main.Init_Byte(103) = ((SelectedFunctionIN(0) >> 7) And &H1) + ((SelectedFunctionOUT(0)) << 1) And &HFF
+        BasStart_Main.Init_Byte(103) = ((SelectedFunctionIN(0) >> 6) And &H1) + ((SelectedFunctionOUT(0)) << 1) And &HFF
 
 
         If Chk_GPI_IN2.Checked Then
@@ -391,7 +391,7 @@ Public Class FrmGPI
             BasStart_Main.Init_Byte(104) = &H1
         End If
         BasStart_Main.Init_Byte(104) = BasStart_Main.Init_Byte(104) + ((SelectedFunctionIN(1) << 2) And &HFC)
-        BasStart_Main.Init_Byte(105) = ((SelectedFunctionIN(1) >> 7) And &H1) + ((SelectedFunctionOUT(1)) << 1) And &HFF
+        BasStart_Main.Init_Byte(105) = ((SelectedFunctionIN(1) >> 6) And &H1) + ((SelectedFunctionOUT(1)) << 1) And &HFF
 
         If Chk_GPI_IN3.Checked Then
             BasStart_Main.Init_Byte(106) = &H0
@@ -399,7 +399,7 @@ Public Class FrmGPI
             BasStart_Main.Init_Byte(106) = &H1
         End If
         BasStart_Main.Init_Byte(106) = BasStart_Main.Init_Byte(106) + ((SelectedFunctionIN(2) << 2) And &HFC)
-        BasStart_Main.Init_Byte(107) = ((SelectedFunctionIN(2) >> 7) And &H1) + ((SelectedFunctionOUT(2)) << 1) And &HFF
+        BasStart_Main.Init_Byte(107) = ((SelectedFunctionIN(2) >> 6) And &H1) + ((SelectedFunctionOUT(2)) << 1) And &HFF
 
 
         If Chk_GPI_IN4.Checked Then
@@ -408,7 +408,7 @@ Public Class FrmGPI
             BasStart_Main.Init_Byte(108) = &H1
         End If
         BasStart_Main.Init_Byte(108) = BasStart_Main.Init_Byte(108) + ((SelectedFunctionIN(3) << 2) And &HFC)
-        BasStart_Main.Init_Byte(109) = ((SelectedFunctionIN(3) >> 7) And &H1) + ((SelectedFunctionOUT(3)) << 1) And &HFF
+        BasStart_Main.Init_Byte(109) = ((SelectedFunctionIN(3) >> 6) And &H1) + ((SelectedFunctionOUT(3)) << 1) And &HFF
 
         If Chk_GPI_IN5.Checked Then
             BasStart_Main.Init_Byte(110) = &H0
@@ -416,7 +416,7 @@ Public Class FrmGPI
             BasStart_Main.Init_Byte(110) = &H1
         End If
         BasStart_Main.Init_Byte(110) = BasStart_Main.Init_Byte(110) + ((SelectedFunctionIN(4) << 2) And &HFC)
-        BasStart_Main.Init_Byte(111) = ((SelectedFunctionIN(4) >> 7) And &H1) + ((SelectedFunctionOUT(4)) << 1) And &HFF
+        BasStart_Main.Init_Byte(111) = ((SelectedFunctionIN(4) >> 6) And &H1) + ((SelectedFunctionOUT(4)) << 1) And &HFF
 
         If Chk_GPI_IN6.Checked Then
             BasStart_Main.Init_Byte(112) = &H0
@@ -425,7 +425,7 @@ Public Class FrmGPI
         End If
         BasStart_Main.Init_Byte(112) = BasStart_Main.Init_Byte(112) + ((SelectedFunctionIN(5) << 2) And &HFC)
 
-        BasStart_Main.Init_Byte(113) = ((SelectedFunctionIN(5) >> 7) And &H1) + ((SelectedFunctionOUT(5)) << 1) And &HFF
+        BasStart_Main.Init_Byte(113) = ((SelectedFunctionIN(5) >> 6) And &H1) + ((SelectedFunctionOUT(5)) << 1) And &HFF
 
         If Chk_GPI_IN7.Checked Then
             BasStart_Main.Init_Byte(114) = &H0
@@ -433,7 +433,7 @@ Public Class FrmGPI
             BasStart_Main.Init_Byte(114) = &H1
         End If
         BasStart_Main.Init_Byte(114) = BasStart_Main.Init_Byte(114) + ((SelectedFunctionIN(6) << 2) And &HFC)
-        BasStart_Main.Init_Byte(115) = ((SelectedFunctionIN(6) >> 7) And &H1) + ((SelectedFunctionOUT(6)) << 1) And &HFF
+        BasStart_Main.Init_Byte(115) = ((SelectedFunctionIN(6) >> 6) And &H1) + ((SelectedFunctionOUT(6)) << 1) And &HFF
 
 
         ' Seven ports with two bytes each cover indexes 102 to 115. They are emitted in ascending
