@@ -37,17 +37,19 @@ Public Class FrmLogSetup
     End Sub
 
     ''' <summary>
-    ''' Closing is cancelled and the form is only hidden, so the same instance and its entries are
-    ''' kept for the next opening.
+    ''' A close by the user is cancelled and the form is only hidden, so the same instance and its
+    ''' entries are kept for the next opening.
     ''' </summary>
     Private Sub FrmLogSetup_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' A modal dialog is only hidden by its close anyway; cancelling it would leave its owner
         ' disabled under Mono.
         If Me.Modal Then Exit Sub
-        '「×」ボタンや[Alt]+[F4]による終了を抑止します
-        e.Cancel = True
-        'Formを非表示にします
-        Me.Visible = False
+        If e.CloseReason = CloseReason.UserClosing Then
+            '「×」ボタンや[Alt]+[F4]による終了を抑止します
+            e.Cancel = True
+            'Formを非表示にします
+            Me.Visible = False
+        End If
     End Sub
     Private Sub Txt_LogTimeStep_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If e.KeyChar < "0"c Or "9"c < e.KeyChar Then
