@@ -1730,7 +1730,7 @@ Partial Class FrmMain
         Me.IN2_Nud_MemoryPosition.Font = New System.Drawing.Font("MS UI Gothic", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.IN2_Nud_MemoryPosition.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.IN2_Nud_MemoryPosition.Location = New System.Drawing.Point(1, 0)
-        Me.IN2_Nud_MemoryPosition.Maximum = New Decimal(New Integer() {2, 0, 0, 0})
+        Me.IN2_Nud_MemoryPosition.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})
         Me.IN2_Nud_MemoryPosition.Name = "IN2_Nud_MemoryPosition"
         Me.IN2_Nud_MemoryPosition.Size = New System.Drawing.Size(81, 28)
         Me.IN2_Nud_MemoryPosition.TabIndex = 6
