@@ -437,7 +437,9 @@ Partial Public Class FrmMain
             tmpResult32 = CDbl(tmpResult7 + tmpResult8 + tmpResult6) * 3.7037037037037036E-08 * 1000000
             ' 1632 and 1504 are 204 * 8 and 188 * 8. With a scaled period of 1000, 1504 / 1000
             ' shows "1.504Mbps".
-            If (IN1_PKT204H) Then
+            If (tmpResult32 = 0) Then
+                tmpResult31 = 0
+            ElseIf (IN1_PKT204H) Then
                 tmpResult31 = CDbl(1632 / tmpResult32)
             Else
                 tmpResult31 = CDbl(1504 / tmpResult32)
@@ -463,7 +465,9 @@ Partial Public Class FrmMain
                 tmpResult4 = 0
             End If
             tmpResult12 = CDbl(tmpResult10 + tmpResult11 + tmpResult9) * 3.7037037037037036E-08 * 1000000
-            If (IN1_PKT204H) Then
+            If (tmpResult12 = 0) Then
+                tmpResult2 = 0
+            ElseIf (IN1_PKT204H) Then
                 tmpResult2 = CDbl(1632 / tmpResult12)
             Else
                 tmpResult2 = CDbl(1504 / tmpResult12)
@@ -530,9 +534,9 @@ Partial Public Class FrmMain
             tmpResult22 = Val(BufStatus_CS5(0, &H55))
             tmpResult12 = Val(BufStatus_CS5(0, &H56)) * 256
             tmpResult5 = Val(BufStatus_CS5(0, &H57)) * 65535
-            ' Bit 0 of register &H58 adds 1677216 to the count. Bit 6 of the same register is read
+            ' Bit 0 of register &H58 adds 16777216 to the count. Bit 6 of the same register is read
             ' separately below.
-            tmpResult21 = Val(BufStatus_CS5(0, &H58) And &H1) * 1677216
+            tmpResult21 = Val(BufStatus_CS5(0, &H58) And &H1) * 16777216
             tmpResult10 = CDbl(tmpResult22 + tmpResult12 + tmpResult5 + tmpResult21) * 3.7037037037037036E-08 * 1000000
             tmpString5 = ToHalfAdjust(tmpResult10 / 1000, 0)
 
