@@ -165,6 +165,10 @@ Public Class SdiOperateTests
                        Expect(1124, 0)                                         ' SETUP,100,0
                        Raise(SDI_Main.Btn_IN1, "OnMouseUp", Press)
                        Poll(Function() SDI_Main.IN1_BP_BlinkTimer.Enabled)
+                       ' Taking In2 while in bypass blinks In2 instead.
+                       Raise(SDI_Main.Btn_IN2, "OnMouseDown", Press)
+                       Expect(115, 1)
+                       Poll(Function() SDI_Main.Btn_IN2.BackColor = Drawing.Color.PaleGreen AndAlso Not SDI_Main.IN1_BP_BlinkTimer.Enabled)
 
                        SDI_Main.Btn_PanelLock.PerformClick()
                        Assert.Equal(1, BasIniFunc.GetIniInt("T1_TF", "PanelLock", IniFile))

@@ -63,7 +63,9 @@ Partial Public Class FrmMain
 
         ' The numerator follows IN2_PKT204H: 1632 is 204 × 8 and 1504 is 188 × 8. With a divisor
         ' of 100, the rate shown is 15.040Mbps.
-        If ((IN2_PKT204H)) Then
+        If (bitrateA = 0) Then
+            bitrate21_Mbps = 0
+        ElseIf ((IN2_PKT204H)) Then
             bitrate21_Mbps = 1632 / bitrateA
         Else
             bitrate21_Mbps = 1504 / bitrateA
@@ -92,7 +94,9 @@ Partial Public Class FrmMain
 
         bitrateB = (frame_box_rateB + frame_box_rateB_failover + frame_box_rateD) * 3.7037037037037036E-08 * 1000000
 
-        If ((IN2_PKT204H)) Then
+        If (bitrateB = 0) Then
+            bitrate21_Mbps = 0
+        ElseIf ((IN2_PKT204H)) Then
             bitrate21_Mbps = 1632 / bitrateB
         Else
             bitrate21_Mbps = 1504 / bitrateB
@@ -180,7 +184,7 @@ Partial Public Class FrmMain
         value_87_91_4 = Val(BufStatus_CS5(1, 85))
         value_87_91_7 = Val(BufStatus_CS5(1, 86)) * &H100
         value_87_91_6 = Val(BufStatus_CS5(1, 87)) * &HFFFF
-        value_87_91_5 = (Val(BufStatus_CS5(1, 88) And &H1)) * 1677216
+        value_87_91_5 = (Val(BufStatus_CS5(1, 88) And &H1)) * 16777216
         value_87_91 = (value_87_91_4 + value_87_91_7 + value_87_91_6 + value_87_91_5) * 3.7037037037037036E-08 * 1000000
         Dim DelayTime_87_91_1000000 As String
         DelayTime_87_91_1000000 = ToHalfAdjust(value_87_91 / 1000, 0)
@@ -382,6 +386,8 @@ Partial Public Class FrmMain
                 If (Data_Byte(1124) = 0) Then
                     IN2_MasterBP_ON = 1
                     IN2_BpON = 1
+                    IN1_BP_BlinkTimer.Enabled = False
+                    IN2_BP_BlinkTimer.Enabled = True
 
                 Else
                     IN2_MasterBP_ON = 0

@@ -177,7 +177,7 @@ ErrorTrap:
     End Sub
 
     Private Sub IN2_BP_BlinkTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles IN2_BP_BlinkTimer.Tick
-        If Not GUI_Connect_OK Then
+        If GUI_Connect_OK = 0 Then
             IN2_BP_BlinkTimer.Enabled = False
             Btn_IN2.BackColor = Color.LightGray
             Exit Sub
