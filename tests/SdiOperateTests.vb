@@ -215,6 +215,18 @@ Public Class SdiOperateTests
                        Assert.Equal("The logs will be cleared. Are you sure?", question())
                        Assert.Equal(0, CInt(Row_index))
 
+                       ' A stop whose file name is taken already says so and gives Log Setup back.
+                       SDI_Main.Btn_Log_Start.PerformClick()
+                       Poll(Function() CInt(Row_index) = 1)
+                       IO.File.WriteAllText(AutoSaveFileName & "_00001_" & Format(Log_Number, "00000") & ".csv", "")
+                       UI.WhenShown(Sub(box)
+                                        saved = UI.AnswerMessage("OK")
+                                        UI.ClickButton(box, "Yes")
+                                    End Sub)
+                       SDI_Main.Btn_Log_Stop.PerformClick()
+                       Assert.StartsWith("An error occurred while stopping the log.", saved())
+                       Assert.True(SDI_Main.Btn_LogSet.Enabled)
+
                        ' A saved log longer than the grid stays at its start with AutoScroll
                        ' unticked and opens at its end with it ticked.
                        Dim grid As DataGridView = SDI_Main.DataGridView1.Controls.OfType(Of DataGridView)().First()

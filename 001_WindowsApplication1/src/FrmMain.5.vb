@@ -5,7 +5,7 @@ Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 
     Private Sub Btn_Log_Stop_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Log_Stop.Click                              '<LOG:画面>LOG STOP(STOP)ボタン
-        ' Any runtime error jumps to ErrorTrap and quietly skips every step that remains.
+        ' Any runtime error jumps to ErrorTrap, which reports it and skips every step that remains.
         On Error GoTo ErrorTrap
         Dim result As Integer
         ' LogStopFlag 0 means logging is running. Setting it to 1 below turns a second click into
@@ -64,7 +64,7 @@ Partial Public Class FrmMain
                     vAutoCloselist(0) = CsvFileNum
                     FileClose(vAutoCloselist) '閉じる
                     ' File.Move throws if newName already exists. Under On Error, that jumps to
-                    ' ErrorTrap and skips the closing of the temp file.
+                    ' ErrorTrap, which closes the temp file.
                     File.Move(dividedCSVFileName, newName)
                     MsgBoxMultiLanguage(New String() {"ログは、" & newName & " に自動保存されています。",
                         "The logs are saved to " & newName & "."},
@@ -78,8 +78,22 @@ Partial Public Class FrmMain
             vTempCloselist(0) = TempFileNum
             FileClose(vTempCloselist) '一時ファイルを閉じる
         End If
+        Exit Sub
 ErrorTrap:
+        Dim errText As String = Err.Description
+        On Error GoTo -1
+        On Error Resume Next
+        If LogStopFlag = 1 Then
+            Btn_LogSet.Enabled = True
+            Dim vErrCloselist() As Integer
+            ReDim vErrCloselist(0)
+            vErrCloselist(0) = TempFileNum
+            FileClose(vErrCloselist) '一時ファイルを閉じる
+        End If
         On Error GoTo 0
+        MsgBoxMultiLanguage(New String() {"ログの停止中にエラーが発生しました。" & vbNewLine & errText,
+            "An error occurred while stopping the log." & vbNewLine & errText},
+            MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
     End Sub
 
     Private Sub Btn_Log_Clear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Log_Clear.Click
@@ -609,8 +623,8 @@ ErrorTrap:
 
             ' ログデータの書き込み
             Try
-                ' A failed row shows a message and the loop goes on to the next row, so one fault
-                ' can bring up the message many times. Only IOException is caught here.
+                ' A failed row shows a message, closes the file and ends the download. Only
+                ' IOException is caught here.
                 WriteLine(FileNumber, CsvData)
             Catch ex As IO.IOException
                 MsgBoxMultiLanguage(New String() {"【ログのダウンロード】" & vbCrLf & vbCrLf & _
@@ -618,6 +632,14 @@ ErrorTrap:
                     "[Log Download]" & vbCrLf & vbCrLf & _
                     "Failed to write the log data."}, _
                     MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                Try
+                    Dim vAutoCloselist() As Integer
+                    ReDim vAutoCloselist(0)
+                    vAutoCloselist(0) = FileNumber
+                    FileClose(vAutoCloselist) '閉じる
+                Catch
+                End Try
+                Exit Sub
             End Try
 
         Next
