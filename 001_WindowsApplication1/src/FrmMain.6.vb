@@ -52,7 +52,9 @@ Partial Public Class FrmMain
             Try
                 ' The whole file is read here only to check its size. The rows are parsed from a
                 ' second reader below.
-                read_data = My.Computer.FileSystem.OpenTextFileReader(fd.FileName).ReadToEnd()
+                Using size_reader As StreamReader = My.Computer.FileSystem.OpenTextFileReader(fd.FileName)
+                    read_data = size_reader.ReadToEnd()
+                End Using
                 ' Counts carriage returns, not data rows. The file starts with a blank line, so
                 ' 10,000 CR-terminated rows give about 10,001.
                 row_count = UBound(read_data.Split(vbCr))
@@ -335,6 +337,7 @@ Partial Public Class FrmMain
         ' unmap & close
         UnmapViewOfFile(mapData)
         CloseHandle(fileMap)
+        fileMap = 0
         mutexForFileMap.Close()
 
         ' re-map
