@@ -39,6 +39,7 @@ Public Class SdiWindowTests
                        status(1917) = 1                                           ' an SDI module
                        WriteBlock(path, "DATA", 4, status.Skip(4).ToArray())
                        SDI_Main.MyClock(Nothing)
+                       Application.DoEvents()                                     ' the lamp is set through BeginInvoke
                        Assert.Equal(1, GUI_Connect_OK)
                        Assert.Equal(Drawing.Color.PaleGreen, SDI_Main.Lbl_Main_Connect.BackColor)
                        Assert.Equal(10, BufStatus_CS5_Other(786 - 16))

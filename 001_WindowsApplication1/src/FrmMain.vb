@@ -70,7 +70,7 @@ Partial Public Class FrmMain
                 SameTimeCounter = SameTimeCounter + 1
                 If (SameTimeCounter > 80) Then
                     GUI_Connect_OK = 0
-                    Lbl_Main_Connect.BackColor = Color.Red
+                    Me.BeginInvoke(New MethodInvoker(Sub() Lbl_Main_Connect.BackColor = Color.Red))
                     LogRestartFlag = 0
                     Exit Sub
                 End If
@@ -156,11 +156,13 @@ Partial Public Class FrmMain
                 LogRestartFlag = 0
             End If
         End If
+        Dim connectColor As Color
         If GUI_Connect_OK Then
-            Lbl_Main_Connect.BackColor = Color.PaleGreen
+            connectColor = Color.PaleGreen
         Else
-            Lbl_Main_Connect.BackColor = Color.Red
+            connectColor = Color.Red
         End If
+        Me.BeginInvoke(New MethodInvoker(Sub() Lbl_Main_Connect.BackColor = connectColor))
     End Sub
     Private Sub Polling_Timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Polling_Timer.Tick
         PID_ErrorFlag_Read()            'To clear Error information when no operation
@@ -286,7 +288,10 @@ Partial Public Class FrmMain
         Dim gPath As New System.Drawing.Drawing2D.GraphicsPath
         gPath.AddEllipse(New Rectangle(0, 0, 12, 12))
         '楕円に切り抜く
+        Dim oldRegion As Region = item.Region
         item.Region = New Region(gPath)
+        If oldRegion IsNot Nothing AndAlso oldRegion IsNot item.Region Then oldRegion.Dispose()
+        gPath.Dispose()
         '新規Bitmap作成
         myBitmap = New Bitmap(Lbl_Indicator_SystemLock.Width, Lbl_Indicator_SystemLock.Height)
         myGraphics = Graphics.FromImage(myBitmap)
@@ -334,9 +339,12 @@ Partial Public Class FrmMain
         Dim light As Color = Color.FromArgb(CType(89, Integer), CType(89, Integer), CType(89, Integer))
         Dim myPen As New Pen(light)
         myGraphics.DrawLine(myPen, 0, 0, 0, 12)
+        myPen.Dispose()
 
         myGraphics.Dispose()
+        Dim oldImage As Image = item.Image
         item.Image = myBitmap
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub FrmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
