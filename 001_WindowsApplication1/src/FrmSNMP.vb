@@ -109,11 +109,13 @@ Public Class FrmSNMP
 
     ' **************************************************************************
     Private Sub FrmSNMP_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Every close request is cancelled, whatever its reason, and the form is only hidden. The
+        ' A close requested by the user is cancelled and the form is only hidden. The
         ' instance and the values in its controls therefore survive for the next time it is shown,
         ' and the title-bar close acts like Cancel.
-        e.Cancel = True
-        Me.Visible = False
+        If e.CloseReason = System.Windows.Forms.CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Visible = False
+        End If
     End Sub
 
 
