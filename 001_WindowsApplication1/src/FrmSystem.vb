@@ -59,9 +59,11 @@ Public Class FrmSystem
         ' A modal dialog is only hidden by its close anyway; cancelling it would leave its owner
         ' disabled under Mono.
         If Me.Modal Then Exit Sub
-        ' Every close request is cancelled, so Cancel and the title-bar close only hide this
+        ' A user close request is cancelled, so Cancel and the title-bar close only hide this
         ' instance, which keeps its state for the next show.
-        e.Cancel = True
-        Me.Visible = False
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Visible = False
+        End If
     End Sub
 End Class
