@@ -111,6 +111,7 @@ Module WATCH_VIEW
 
 
         '-----------------------------------------------------------
-        TIME.dateTimeModule.Value = CDate(Str_TimeViewYear & "/" & Str_TimeViewMonth & "/" & Str_TimeViewDay & " " & Str_TimeViewHour & ":" & Str_TimeViewMinuts & ":" & Str_TimeViewSecond)
+        Dim strDateTime As String = Str_TimeViewYear & "/" & Str_TimeViewMonth & "/" & Str_TimeViewDay & " " & Str_TimeViewHour & ":" & Str_TimeViewMinuts & ":" & Str_TimeViewSecond
+        If IsDate(strDateTime) Then TIME.dateTimeModule.Value = CDate(strDateTime)
     End Sub
 End Module
