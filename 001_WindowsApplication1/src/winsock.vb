@@ -70,6 +70,7 @@ Module winsock
 
       If (threadClient Is Nothing) Then
          threadClient = New Thread(AddressOf ClientListenMain)
+         threadClient.IsBackground = True
          threadClient.Start()
       Else
          abortflag = True
@@ -126,7 +127,11 @@ Module winsock
 
             End If
          Catch ex As Exception
+            If (client IsNot Nothing) Then
+               client.Close()
+            End If
             client = Nothing
+            Thread.Sleep(1000)
          End Try
 
       End While
