@@ -172,17 +172,18 @@ Public Class AddModule
             If objSck.Available > 0 Then
                 ' The second read overwrites the buffer from the start, so only this chunk is
                 ' checked.
-                objStm.Read(ReceiveBuffer, 0, 2048)
+                Dim BytesRead As Integer = objStm.Read(ReceiveBuffer, 0, 2048)
 
-                If ReceiveBuffer(0) = Asc("D") And ReceiveBuffer(1) = Asc("A") And ReceiveBuffer(2) = Asc("T") And ReceiveBuffer(3) = Asc("A") Then
+                If BytesRead > 1917 AndAlso ReceiveBuffer(0) = Asc("D") And ReceiveBuffer(1) = Asc("A") And ReceiveBuffer(2) = Asc("T") And ReceiveBuffer(3) = Asc("A") Then
                     ' Reads offset 1917, which falls inside the 2048-byte buffer.
                     ModuleType = ReceiveBuffer(1916 + 1)
                 End If
 
-                objStm.Close()
-                objSck.Close()
             End If
         End If
+
+        objStm.Close()
+        objSck.Close()
 
         Return ModuleType
     End Function
