@@ -97,10 +97,11 @@ Module SettingImportExport
 
         Dim i As Integer
         Dim n As Integer
+        Dim Copied As Boolean = False
 
         ' Makes up to four attempts, 500 ms apart. If the mapping never opens, this takes about 2
-        ' s and returns with every buffer as it was. An open mapping handle is kept across
-        ' attempts and reopened only while it is still zero.
+        ' s and raises InvalidOperationException with every buffer as it was. An open mapping
+        ' handle is kept across attempts and reopened only while it is still zero.
         For RetryCount As Integer = 0 To 3
             If fileMap = CType(0, IntPtr) Then
                 ' 4 is FILE_MAP_READ, so only read access is requested.
@@ -112,10 +113,12 @@ Module SettingImportExport
             If ((fileMap <> CType(0, IntPtr)) And (mapData <> CType(0, IntPtr))) Then
                 Thread.Sleep(500)
                 ' A successful attempt always waits 500 ms before this point. If the mutex is not
-                ' free within another 500 ms, the method returns without copying or unpacking. The
-                ' buffers then keep their earlier contents, and mapData still holds the view for
-                ' ExitImportExport.
-                If mutexForFileMap.WaitOne(500, False) = False Then Exit Sub
+                ' free within another 500 ms, the method raises TimeoutException without copying or
+                ' unpacking. The buffers then keep their earlier contents, and mapData still holds
+                ' the view for ExitImportExport.
+                If mutexForFileMap.WaitOne(500, False) = False Then
+                    Throw New TimeoutException("The shared settings memory could not be locked.")
+                End If
                 ' Copies Data_Byte.Count() bytes, which is 2049 because the array is declared
                 ' (2048) and VB bounds are inclusive. The mapped section has to be at least that
                 ' long.
@@ -154,12 +157,16 @@ Module SettingImportExport
                     BufStatus_CS5_Other(i + 768) = Data_Byte(i + &H10 + 768)
                 Next
                 ' Stops retrying after the first successful copy.
+                Copied = True
                 Exit For
             End If
             Thread.Sleep(500)
         Next
 
         err = Marshal.GetLastWin32Error()
+        If Not Copied Then
+            Throw New InvalidOperationException("The shared settings memory could not be opened.")
+        End If
     End Sub
 
     ''' <summary>
