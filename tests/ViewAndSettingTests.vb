@@ -85,6 +85,9 @@ Public Class ViewAndSettingTests
                        Assert.True(WaitFor(Function() sdi.Btn_IN2.BackColor = Drawing.Color.Lime AndAlso ts.Btn_IN2.BackColor = Drawing.Color.Lime))
                        Assert.Equal(1, Status(SdiTitle, 115) And 1)
                        Assert.Equal(1, Status(TsTitle, 16))
+                       ' Bypass with In2 selected blinks In2, not In1.
+                       SendStringDataMain("SETUP,100,0" & vbCrLf, SdiTitle)
+                       Assert.True(WaitFor(Function() sdi.IN2_BP_BlinkTimer.Enabled AndAlso Not sdi.IN1_BP_BlinkTimer.Enabled))
 
                        ' A second View only brings the open one to the front.
                        manager.BtnShowWatchDlg.PerformClick()

@@ -67,7 +67,10 @@ Public Class WatchSDI
         ' The region clips the label to a 12-pixel circle. The bitmap is sized from
         ' Lbl_Indicator_IN1, which works because both indicators share its size.
         path.AddEllipse(New Rectangle(0, 0, 12, 12))
+        Dim oldRegion As Region = item.Region
         item.Region = New Region(path)
+        path.Dispose()
+        If oldRegion IsNot Nothing Then oldRegion.Dispose()
 
         bm = New Bitmap(Lbl_Indicator_IN1.Width, Lbl_Indicator_IN1.Height)
         g = Graphics.FromImage(bm)
@@ -90,10 +93,13 @@ Public Class WatchSDI
         Dim bgColor As Color = Color.FromArgb(89, 89, 89)
         Dim bgBrash As New Pen(bgColor)
         g.DrawLine(bgBrash, 0, 0, 0, 12)
+        bgBrash.Dispose()
 
         g.Dispose()
 
+        Dim oldImage As Image = item.Image
         item.Image = bm
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
     Private Sub Btn_IN1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_IN1.Click
 
@@ -239,6 +245,8 @@ Public Class WatchSDI
                     If Data_Byte(1124) = 0 Then
                         IN2_MasterBP_ON = 1
                         IN2_BpON = 1
+                        IN2_BP_BlinkTimer.Enabled = True
+                        IN1_BP_BlinkTimer.Enabled = False
                     Else
                         IN2_MasterBP_ON = 0
                         IN2_BpON = 0
@@ -268,7 +276,7 @@ Public Class WatchSDI
                 IN2_Led_NoEmbeddedAudio.BackColor = Color.Gray
                 IN2_Lbl_AudioCSParityError.BackColor = Color.Gray
                 IN2_Lbl_AudioMuteError.BackColor = Color.Gray
-                IN1_BP_BlinkTimer.Enabled = True
+                IN1_BP_BlinkTimer.Enabled = ((Data_Byte(115) And 1) = 0)
             Else
                 IN1_BP_BlinkTimer.Enabled = False
                 ' The bytes from 1071 to 1085 are masks shared by both inputs. A set mask shows
@@ -579,6 +587,7 @@ Public Class WatchSDI
         Catch e As System.ArgumentOutOfRangeException
             Return
         Catch e As System.Threading.AbandonedMutexException
+            mutexForFileMap.ReleaseMutex()
             Return
         Catch e As System.InvalidOperationException
             Return
