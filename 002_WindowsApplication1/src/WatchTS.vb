@@ -97,7 +97,10 @@ Public Class WatchTS
         'GraphicsPathで楕円を描く
         gp.AddEllipse(New Rectangle(0, 0, 12, 12))
         'パスが表す楕円でラベルを丸くする
+        Dim oldRegion As Region = item.Region
         item.Region = New Region(gp)
+        gp.Dispose()
+        If oldRegion IsNot Nothing Then oldRegion.Dispose()
         '表示するBitmapを作成する
         Dim bmp As New Bitmap(Me.Lbl_Indicator_IN1.Width, Me.Lbl_Indicator_IN1.Height)
 
@@ -120,11 +123,14 @@ Public Class WatchTS
         Dim PEN As System.Drawing.Pen = New System.Drawing.Pen(strBackColor)
         ' The left edge is painted in the form background colour (89, 89, 89).
         g.DrawLine(PEN, 0, 0, 0, 12)
+        PEN.Dispose()
 
         g.Dispose()
 
         '変更したBitmapを表示する
+        Dim oldImage As Image = item.Image
         item.Image = bmp
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
     ''' <summary>
     ''' The selection command takes 0 for IN1 and 1 for IN2. The bypass command uses SETUP,18 with 1
@@ -901,7 +907,6 @@ Public Class WatchTS
             Btn_IN1.BackColor = Color.LightGray
             Btn_IN2.BackColor = Color.Lime
         End If
-        SameTimeCounter = 0
         ' The copy is offset by 16, so BufStatus_CS5_Other(n) holds Data_Byte(n + 16). For
         ' example, index 807 is Data_Byte(823), 808 is 824, 809 is 825, 810 is 826, and 1026 is
         ' Data_Byte(1042). The loop covers BufStatus indices 768 to 1901 and Data_Byte indices 784
@@ -960,15 +965,19 @@ Public Class WatchTS
         timer.Change(-1, -1)
         Call System.Threading.Thread.Sleep(1000)
 
-        ' The mutex is closed only when a view was mapped. If Load never mapped one, the mutex
-        ' stays open.
+        ' The view is unmapped only when one was mapped. The mapping handle and the mutex are
+        ' closed whenever they were opened.
         If mapData = CType(Nothing, IntPtr) Then
             'NOP
         Else
             Call BasStart_Main.UnmapViewOfFile(mapData)
             mapData = CType(Nothing, IntPtr)
+        End If
+        If fileMap <> IntPtr.Zero Then
             Call BasStart_Main.CloseHandle(fileMap)
             fileMap = CType(Nothing, IntPtr)
+        End If
+        If mutexForFileMap IsNot Nothing Then
             mutexForFileMap.Close()
         End If
     End Sub
@@ -1113,6 +1122,7 @@ Public Class WatchTS
             Catch ex As System.ArgumentOutOfRangeException
                 Exit Sub
             Catch ex As System.Threading.AbandonedMutexException
+                mutexForFileMap.ReleaseMutex()
                 Exit Sub
             Catch ex As InvalidOperationException
                 Exit Sub
