@@ -83,12 +83,14 @@ Public Class FrmIP
     End Sub
 
     ''' <summary>
-    ''' Closing is cancelled and the form is only hidden, so its controls and any typed values
-    ''' survive to the next show, and Load does not run again.
+    ''' A close by the user is cancelled and the form is only hidden, so its controls and any typed
+    ''' values survive to the next show, and Load does not run again.
     ''' </summary>
     Private Sub FrmIP_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        e.Cancel = True
-        Me.Visible = False
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Visible = False
+        End If
 
     End Sub
 
