@@ -198,6 +198,13 @@ Public Class SdiDialogTests
     <Fact>
     Public Sub TimeSetsTheClockManuallyFromThePcAndByNtpAndShowsTheNtpSettingsAgain()
         UI.Run(Sub()
+                   LoadStatus(New Byte(2047) {})                              ' the module's clock reads day 0, month 0
+                   Dim picked As Date
+                   Open(SDI_Main.Btn_Time, Sub(f)
+                                               picked = CType(f, FrmTIME).dateTimeModule.Value
+                                               UI.ClickButton(f, "Cancel")
+                                           End Sub)
+                   Assert.Equal(Now.Date, picked.Date)
                    LoadStatus(Status(Helper, Function(b) True))
                    Dim manual As Byte() = Nothing, fromPc As Byte() = Nothing
                    Open(SDI_Main.Btn_Time, Sub(f)

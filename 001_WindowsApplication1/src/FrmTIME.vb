@@ -68,14 +68,15 @@ Public Class FrmTIME
         End If
         nudIP4.Value = intDisplay
 
-        ' The joined string is converted implicitly using the current culture. A combination that
-        ' does not parse throws during load.
-        dateTimeModule.Value = BasStart_Main.Str_TimeViewYear & _
+        ' The joined string is converted using the current culture. A combination that does not
+        ' parse, such as a zero day or month from the module's clock, leaves the picker as it is.
+        Dim strDateTime As String = BasStart_Main.Str_TimeViewYear & _
                                            "/" & BasStart_Main.Str_TimeViewMonth & _
                                            "/" & BasStart_Main.Str_TimeViewDay & _
                                            " " & BasStart_Main.Str_TimeViewHour & _
                                            ":" & BasStart_Main.Str_TimeViewMinuts & _
                                            ":" & BasStart_Main.Str_TimeViewSecond
+        If IsDate(strDateTime) Then dateTimeModule.Value = CDate(strDateTime)
     End Sub
 
     ''' <summary>
