@@ -244,16 +244,19 @@ Public Class SdiDialogTests
     Public Sub LogSetupSendsTheModeKeepsTheMaximumInTheIniAndShowsThemAgain()
         UI.Run(Sub()
                    LoadStatus(Status(Helper, Function(b) True))
+                   Dim modeShown As String = Nothing
                    Open(SDI_Main.Btn_LogSet, Sub(f)
                                                  LogSetup.Chk_TimeMode.Checked = True
                                                  LogSetup.nudTimeStep.Value = 5
                                                  LogSetup.Txt_MaxLogEvent.Text = "500"
                                                  UI.ClickButton(f, "OK")
+                                                 ' read before the window's 20 ms poll shows the old status again
+                                                 modeShown = SDI_Main.Lbl_LogMode.Text
                                              End Sub)
                    Dim sent As Byte() = Status(Helper, Function(b) b(1905) = 1 AndAlso b(1910) = 5)
                    Assert.Equal({1, 5}, At(sent, 1905, 1910))
                    Assert.Equal("500", GetIni("DLG_TF", "MaxLogEvent", "", IniFile))
-                   Assert.Equal("- Time Mode -", SDI_Main.Lbl_LogMode.Text)
+                   Assert.Equal("- Time Mode -", modeShown)
                    LoadStatus(sent)
                    Dim timeMode As Boolean, stepShown As Decimal, maxShown As String = Nothing
                    Open(SDI_Main.Btn_LogSet, Sub(f)
