@@ -765,9 +765,9 @@ Module BasStart_Main
         Dim Tmp As Integer
         Dim szCmd As String
         '**************************************
-        Init_Byte(WM_CLOSE) = BasIniFunc.GetPrivateProfileInt("SDI_Common", "FunctionMode", 0, IniFileName)
+        Init_Byte(16) = BasIniFunc.GetPrivateProfileInt("SDI_Common", "FunctionMode", 0, IniFileName)
         Init_Byte(17) = BasIniFunc.GetPrivateProfileInt("SDI_Common", "AutoModeSelect", 0, IniFileName)
-        Init_Byte(WM_QUIT) = BasIniFunc.GetPrivateProfileInt("SDI_Common", "DelayTime_Input1_Frame", 0, IniFileName)
+        Init_Byte(18) = BasIniFunc.GetPrivateProfileInt("SDI_Common", "DelayTime_Input1_Frame", 0, IniFileName)
         Init_Byte(19) = BasIniFunc.GetPrivateProfileInt("SDI_Common", "DelayTime_Input2_Frame", 0, IniFileName)
         Tmp = BasIniFunc.GetPrivateProfileInt("SDI_Common", "DelayTime_Input1_Line", 0, IniFileName)
         ' 16-bit fields are split little-endian over two setup addresses, low byte first. For
@@ -813,10 +813,7 @@ Module BasStart_Main
         If Init_Byte(100) = 0 Then
             szCmd += "SETUP,98,0" & vbCrLf
         End If
-        ' WM_CLOSE (&H10 = 16) and WM_QUIT (&H12 = 18) serve here and above as Init_Byte indices,
-        ' so this loop runs over 16 to 45. Changing either constant would silently shift setup
-        ' addresses in both this sender and SaveCommonSettingData.
-        For i = WM_CLOSE To 45
+        For i = 16 To 45
             szCmd += "SETUP," & i.ToString & "," & Init_Byte(i).ToString & vbCrLf
         Next
         For i = 98 To 100
@@ -977,9 +974,9 @@ Module BasStart_Main
     End Sub
 
     Private Sub SaveCommonSettingData(ByVal INIFileName As String)
-        BasIniFunc.WriteIniInt("SDI_Common", "FunctionMode", Init_Byte(WM_CLOSE), INIFileName)
+        BasIniFunc.WriteIniInt("SDI_Common", "FunctionMode", Init_Byte(16), INIFileName)
         BasIniFunc.WriteIniInt("SDI_Common", "AutoModeSelect", Init_Byte(17), INIFileName)
-        BasIniFunc.WriteIniInt("SDI_Common", "DelayTime_Input1_Frame", Init_Byte(WM_QUIT), INIFileName)
+        BasIniFunc.WriteIniInt("SDI_Common", "DelayTime_Input1_Frame", Init_Byte(18), INIFileName)
         BasIniFunc.WriteIniInt("SDI_Common", "DelayTime_Input2_Frame", Init_Byte(19), INIFileName)
         ' Rebuilds each 16-bit value as low + high * 256, the inverse of the split in
         ' SendCommonSettingData. Byte times Integer widens to Integer, so this cannot overflow.
