@@ -1,4 +1,0 @@
-Partial Class FrmErrorSetup
-    Inherits System.Windows.Forms.Form
-
-End Class
