@@ -86,8 +86,8 @@ Module BasLogSetupFunc
             LogSetup.Chk_Trg_IN_Error.Checked = False
         End If
 
-        ' Bits 4 and 8 share one check box, so bit 8 decides its state here.
-        If (LogEventTrgBuff And 8) Then     'LOCK
+        ' Bits 4 and 8 share one check box, so either bit checks it.
+        If (LogEventTrgBuff And 12) Then    'LOCK
             LogSetup.Chk_Trg_IN_Error.Checked = True
         Else
             LogSetup.Chk_Trg_IN_Error.Checked = False

@@ -244,8 +244,11 @@ Public Class SdiDialogTests
     Public Sub LogSetupSendsTheModeKeepsTheMaximumInTheIniAndShowsThemAgain()
         UI.Run(Sub()
                    LoadStatus(Status(Helper, Function(b) True))
-                   Dim modeShown As String = Nothing
+                   ' no trigger mask stored yet: the default (SELECT, OUT and IN errors) is shown
+                   If File.Exists(IniFile) Then File.WriteAllLines(IniFile, File.ReadAllLines(IniFile).Where(Function(l) Not l.StartsWith("LogEventTrgBuff")))
+                   Dim modeShown As String = Nothing, inErrorShown As Boolean
                    Open(SDI_Main.Btn_LogSet, Sub(f)
+                                                 inErrorShown = LogSetup.Chk_Trg_IN_Error.Checked
                                                  LogSetup.Chk_TimeMode.Checked = True
                                                  LogSetup.nudTimeStep.Value = 5
                                                  LogSetup.Txt_MaxLogEvent.Text = "500"
@@ -256,6 +259,8 @@ Public Class SdiDialogTests
                    Dim sent As Byte() = Status(Helper, Function(b) b(1905) = 1 AndAlso b(1910) = 5)
                    Assert.Equal({1, 5}, At(sent, 1905, 1910))
                    Assert.Equal("500", GetIni("DLG_TF", "MaxLogEvent", "", IniFile))
+                   Assert.True(inErrorShown)
+                   Assert.Equal("15", GetIni("DLG_TF", "LogEventTrgBuff", "", IniFile))
                    Assert.Equal("- Time Mode -", modeShown)
                    LoadStatus(sent)
                    Dim timeMode As Boolean, stepShown As Decimal, maxShown As String = Nothing
