@@ -15,7 +15,7 @@ Module BasLogViewFunc
     Private RowAddDelegate2 As New SetRowAddDelegate2(AddressOf SetRowAdd2)
     Public FileWrite As System.Text.Encoding = System.Text.Encoding.GetEncoding("shift_jis")
 
-    Private logViewLock As New Object
+    Public logViewLock As New Object
     Private dg As New DataGridView
     Private EventDataOld As Int64 = 0
     Private Col As Integer = 0

@@ -66,10 +66,13 @@ Module BasMainStatusFunc
             Next Buf_CRC
 
         Else
-            For N = 0 To 255
-                ' Builds 256 little endian words from Log_Byte 0 to 511.
-                BasStart_Main.BufLog(N) = BasStart_Main.Log_Byte(N * 2) + (BasStart_Main.Log_Byte((N * 2) + 1) * &H100)
-            Next N
+            ' Taken with GetLogData's lock, so its copy never sees a half-written record.
+            SyncLock logViewLock
+                For N = 0 To 255
+                    ' Builds 256 little endian words from Log_Byte 0 to 511.
+                    BasStart_Main.BufLog(N) = BasStart_Main.Log_Byte(N * 2) + (BasStart_Main.Log_Byte((N * 2) + 1) * &H100)
+                Next N
+            End SyncLock
         End If
 		
 L0:

@@ -54,6 +54,18 @@ Public Class SdiWindowTests
                        Assert.Equal(2, INIT_DONE)
                        Assert.Equal(1, BufLog((8 + 6) \ 2))
                        Assert.Equal(4 * 256 + 5, BufLog((8 + 10) \ 2))
+
+                       ' the next LOG block, taken while GetLogData copies the buffer, waits for the copy
+                       record(10) = 6
+                       WriteBlock(path, "LOG ", 8, record)
+                       Dim receiver As New Threading.Thread(Sub() SDI_Main.MyClock(Nothing))
+                       SyncLock logViewLock
+                           receiver.Start()
+                           Threading.Thread.Sleep(300)
+                           Assert.Equal(4 * 256 + 5, BufLog((8 + 10) \ 2))
+                       End SyncLock
+                       receiver.Join()
+                       Assert.Equal(4 * 256 + 6, BufLog((8 + 10) \ 2))
                        SDI_Main.Hide()
                    End Sub)
         Finally
